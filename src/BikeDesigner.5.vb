@@ -3,16 +3,6 @@ Partial Public Class BikeDesigner
 
 #Region "Form"
 
-    Private Declare Function SendMessage _
-    Lib "user32.dll" _
-    Alias "SendMessageA" ( _
-    ByVal hwnd As IntPtr, _
-    ByVal wMsg As Integer, _
-    ByVal wParam As Integer, _
-    ByVal lParam As Integer) As Integer
-    Private Declare Function ReleaseCapture _
-    Lib "user32.dll" () As Integer
-    Private Const WM_NCLBUTTONDOWN As Integer = &HA1
     Private Sub HoverButtonBand1_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles HoverButtonBand1.MouseDown
         ReleaseCapture()
         ' WM_NCLBUTTONDOWN with wParam 2 (HTCAPTION) makes Windows treat the press as a press

@@ -7,10 +7,10 @@ Partial Class BikeDesigner
     Friend WithEvents Label76 As System.Windows.Forms.Label
     Friend WithEvents Label77 As System.Windows.Forms.Label
     Friend WithEvents Label78 As System.Windows.Forms.Label
-    Friend WithEvents ckbNenndrehzahl As Evritec.Forms.Controls.HoverGradientButton
-    Friend WithEvents ckbMaxDrehzahl As Evritec.Forms.Controls.HoverGradientButton
+    Friend WithEvents ckbNenndrehzahl As Lybra.Forms.Controls.HoverGradientButton
+    Friend WithEvents ckbMaxDrehzahl As Lybra.Forms.Controls.HoverGradientButton
     Friend WithEvents HelpProvider As System.Windows.Forms.HelpProvider
-    Friend WithEvents btnClose As Evritec.Forms.Controls.HoverGradientButton
+    Friend WithEvents btnClose As Lybra.Forms.Controls.HoverGradientButton
     Friend WithEvents pnlLogo As System.Windows.Forms.Panel
 
 End Class
