@@ -177,12 +177,14 @@ Partial Public Class BikeDesigner
     Private Sub gpltransmission_VisibleChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles gpltransmission.VisibleChanged
 
         If gpltransmission.Visible Then
-            ' The circumference is recomputed here without checking ckbRadumfang. A hand-entered
-            ' value is therefore replaced each time the panel is shown.
-            txbRadumfang.Text = clsCalc.Reifenumfang
-            ' Radumf takes the text exactly as shown in the box. It is set before the top speed
-            ' calls below.
-            clsCalc.Radumf = txbRadumfang.Text
+            ' While ckbRadumfang is selected, the hand-entered circumference is kept. Otherwise it
+            ' is recomputed from the tyre sizes held in clsCalc.
+            If Not ckbRadumfang.Selected Then
+                txbRadumfang.Text = clsCalc.Reifenumfang
+                ' Radumf takes the text exactly as shown in the box. It is set before the top speed
+                ' calls below.
+                clsCalc.Radumf = txbRadumfang.Text
+            End If
 
             ' Only the top speeds are refreshed here, because the overall ratios come from the
             ' drive and gear ratios alone. If any input is empty, nothing is cleared and the old
