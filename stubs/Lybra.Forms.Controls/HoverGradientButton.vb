@@ -114,17 +114,17 @@ Public Class HoverGradientButton
     End Sub
 
     Protected Overrides Sub OnPaintBackground(ByVal e As PaintEventArgs)
+        Dim colours As Color() = {BackColor1, BackColor2}
         If pressed Then
-            GradientPanelXP.FillGradient(e.Graphics, ClientRectangle, ClickColor1, ClickColor2, LinearGradientMode.Vertical)
+            colours = {ClickColor1, ClickColor2}
         ElseIf Selected AndAlso hovering Then
-            GradientPanelXP.FillGradient(e.Graphics, ClientRectangle, SelectedHoverColor1, SelectedHoverColor2, LinearGradientMode.Vertical)
+            colours = {SelectedHoverColor1, SelectedHoverColor2}
         ElseIf Selected Then
-            GradientPanelXP.FillGradient(e.Graphics, ClientRectangle, SelectedColor1, SelectedColor2, LinearGradientMode.Vertical)
+            colours = {SelectedColor1, SelectedColor2}
         ElseIf hovering Then
-            GradientPanelXP.FillGradient(e.Graphics, ClientRectangle, HoverColor1, HoverColor2, LinearGradientMode.Vertical)
-        Else
-            GradientPanelXP.FillGradient(e.Graphics, ClientRectangle, BackColor1, BackColor2, LinearGradientMode.Vertical)
+            colours = {HoverColor1, HoverColor2}
         End If
+        GradientPanelXP.FillGradient(e.Graphics, ClientRectangle, colours(0), colours(1), LinearGradientMode.Vertical)
     End Sub
 
     Protected Overrides Sub OnPaint(ByVal e As PaintEventArgs)
