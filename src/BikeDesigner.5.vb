@@ -151,68 +151,74 @@ Partial Public Class BikeDesigner
         ' This is stored before the checks, so an empty box is stored as well.
         clsCalc.Prim = txbPrimaer.Text
         ' Each gear is handled on its own, so an empty gear box clears only that gear's
-        ' overall ratio.
-        If txbGang1.Text <> "" AndAlso txbPrimaer.Text <> "" AndAlso txbSekundaer.Text <> "" Then
-            ' The guards only test for empty text. CDbl throws on text it cannot parse, such
-            ' as a lone comma or a space.
+        ' overall ratio and top speed.
+        If IsNumeric(txbGang1.Text) AndAlso txbGang1.Text <> "0" AndAlso IsNumeric(txbPrimaer.Text) AndAlso txbSekundaer.Text <> "" Then
+            ' IsNumeric keeps text that CDbl cannot parse, such as a lone comma or a space,
+            ' out of the calculation. A gear of "0" counts as no gear, as in its own handler.
             txbGesueb1.Text = clsCalc.Gesamtuebersetzung(CDbl(txbGang1.Text))
-            If txbRadumfang.Text <> "" AndAlso txbMaxdrehzahl.Text <> "" Then
+            If IsNumeric(txbRadumfang.Text) AndAlso IsNumeric(txbMaxdrehzahl.Text) Then
                 txbVmax1.Text = CStr(clsCalc.Vmax(CDbl(txbGang1.Text)))
             Else
                 txbVmax1.Text = ""
             End If
         Else
             txbGesueb1.Text = ""
+            txbVmax1.Text = ""
         End If
-        If txbGang2.Text <> "" AndAlso txbPrimaer.Text <> "" AndAlso txbSekundaer.Text <> "" Then
+        If IsNumeric(txbGang2.Text) AndAlso txbGang2.Text <> "0" AndAlso IsNumeric(txbPrimaer.Text) AndAlso txbSekundaer.Text <> "" Then
             txbGesueb2.Text = clsCalc.Gesamtuebersetzung(CDbl(txbGang2.Text))
-            If txbRadumfang.Text <> "" AndAlso txbMaxdrehzahl.Text <> "" Then
+            If IsNumeric(txbRadumfang.Text) AndAlso IsNumeric(txbMaxdrehzahl.Text) Then
                 txbVmax2.Text = CStr(clsCalc.Vmax(CDbl(txbGang2.Text)))
             Else
                 txbVmax2.Text = ""
             End If
         Else
             txbGesueb2.Text = ""
+            txbVmax2.Text = ""
         End If
-        If txbGang3.Text <> "" AndAlso txbPrimaer.Text <> "" AndAlso txbSekundaer.Text <> "" Then
+        If IsNumeric(txbGang3.Text) AndAlso txbGang3.Text <> "0" AndAlso IsNumeric(txbPrimaer.Text) AndAlso txbSekundaer.Text <> "" Then
             txbGesueb3.Text = clsCalc.Gesamtuebersetzung(CDbl(txbGang3.Text))
-            If txbRadumfang.Text <> "" AndAlso txbMaxdrehzahl.Text <> "" Then
+            If IsNumeric(txbRadumfang.Text) AndAlso IsNumeric(txbMaxdrehzahl.Text) Then
                 txbVmax3.Text = CStr(clsCalc.Vmax(CDbl(txbGang3.Text)))
             Else
                 txbVmax3.Text = ""
             End If
         Else
             txbGesueb3.Text = ""
+            txbVmax3.Text = ""
         End If
-        If txbGang4.Text <> "" AndAlso txbPrimaer.Text <> "" AndAlso txbSekundaer.Text <> "" Then
+        If IsNumeric(txbGang4.Text) AndAlso txbGang4.Text <> "0" AndAlso IsNumeric(txbPrimaer.Text) AndAlso txbSekundaer.Text <> "" Then
             txbGesueb4.Text = clsCalc.Gesamtuebersetzung(CDbl(txbGang4.Text))
-            If txbRadumfang.Text <> "" AndAlso txbMaxdrehzahl.Text <> "" Then
+            If IsNumeric(txbRadumfang.Text) AndAlso IsNumeric(txbMaxdrehzahl.Text) Then
                 txbVmax4.Text = CStr(clsCalc.Vmax(CDbl(txbGang4.Text)))
             Else
                 txbVmax4.Text = ""
             End If
         Else
             txbGesueb4.Text = ""
+            txbVmax4.Text = ""
         End If
-        If txbGang5.Text <> "" AndAlso txbPrimaer.Text <> "" AndAlso txbSekundaer.Text <> "" Then
+        If IsNumeric(txbGang5.Text) AndAlso txbGang5.Text <> "0" AndAlso IsNumeric(txbPrimaer.Text) AndAlso txbSekundaer.Text <> "" Then
             txbGesueb5.Text = clsCalc.Gesamtuebersetzung(CDbl(txbGang5.Text))
-            If txbRadumfang.Text <> "" AndAlso txbMaxdrehzahl.Text <> "" Then
+            If IsNumeric(txbRadumfang.Text) AndAlso IsNumeric(txbMaxdrehzahl.Text) Then
                 txbVmax5.Text = CStr(clsCalc.Vmax(CDbl(txbGang5.Text)))
             Else
                 txbVmax5.Text = ""
             End If
         Else
             txbGesueb5.Text = ""
+            txbVmax5.Text = ""
         End If
-        If txbGang6.Text <> "" AndAlso txbPrimaer.Text <> "" AndAlso txbSekundaer.Text <> "" Then
+        If IsNumeric(txbGang6.Text) AndAlso txbGang6.Text <> "0" AndAlso IsNumeric(txbPrimaer.Text) AndAlso txbSekundaer.Text <> "" Then
             txbGesueb6.Text = clsCalc.Gesamtuebersetzung(CDbl(txbGang6.Text))
-            If txbRadumfang.Text <> "" AndAlso txbMaxdrehzahl.Text <> "" Then
+            If IsNumeric(txbRadumfang.Text) AndAlso IsNumeric(txbMaxdrehzahl.Text) Then
                 txbVmax6.Text = CStr(clsCalc.Vmax(CDbl(txbGang6.Text)))
             Else
                 txbVmax6.Text = ""
             End If
         Else
             txbGesueb6.Text = ""
+            txbVmax6.Text = ""
         End If
     End Sub
 
@@ -232,9 +238,9 @@ Partial Public Class BikeDesigner
             ' recomputed.
             txbSekundaer.Text = clsCalc.Sekundaeruebersetzung
             clsCalc.Sekund = txbSekundaer.Text
-            If txbGang1.Text <> "" AndAlso txbPrimaer.Text <> "" AndAlso txbSekundaer.Text <> "" Then
+            If IsNumeric(txbGang1.Text) AndAlso txbGang1.Text <> "0" AndAlso IsNumeric(txbPrimaer.Text) AndAlso txbSekundaer.Text <> "" Then
                 txbGesueb1.Text = clsCalc.Gesamtuebersetzung(CDbl(txbGang1.Text))
-                If txbRadumfang.Text <> "" AndAlso txbMaxdrehzahl.Text <> "" Then
+                If IsNumeric(txbRadumfang.Text) AndAlso IsNumeric(txbMaxdrehzahl.Text) Then
                     txbVmax1.Text = CStr(clsCalc.Vmax(CDbl(txbGang1.Text)))
                 Else
                     txbVmax1.Text = ""
@@ -242,9 +248,9 @@ Partial Public Class BikeDesigner
             Else
                 txbGesueb1.Text = ""
             End If
-            If txbGang2.Text <> "" AndAlso txbPrimaer.Text <> "" AndAlso txbSekundaer.Text <> "" Then
+            If IsNumeric(txbGang2.Text) AndAlso txbGang2.Text <> "0" AndAlso IsNumeric(txbPrimaer.Text) AndAlso txbSekundaer.Text <> "" Then
                 txbGesueb2.Text = clsCalc.Gesamtuebersetzung(CDbl(txbGang2.Text))
-                If txbRadumfang.Text <> "" AndAlso txbMaxdrehzahl.Text <> "" Then
+                If IsNumeric(txbRadumfang.Text) AndAlso IsNumeric(txbMaxdrehzahl.Text) Then
                     txbVmax2.Text = CStr(clsCalc.Vmax(CDbl(txbGang2.Text)))
                 Else
                     txbVmax2.Text = ""
@@ -252,9 +258,9 @@ Partial Public Class BikeDesigner
             Else
                 txbGesueb2.Text = ""
             End If
-            If txbGang3.Text <> "" AndAlso txbPrimaer.Text <> "" AndAlso txbSekundaer.Text <> "" Then
+            If IsNumeric(txbGang3.Text) AndAlso txbGang3.Text <> "0" AndAlso IsNumeric(txbPrimaer.Text) AndAlso txbSekundaer.Text <> "" Then
                 txbGesueb3.Text = clsCalc.Gesamtuebersetzung(CDbl(txbGang3.Text))
-                If txbRadumfang.Text <> "" AndAlso txbMaxdrehzahl.Text <> "" Then
+                If IsNumeric(txbRadumfang.Text) AndAlso IsNumeric(txbMaxdrehzahl.Text) Then
                     txbVmax3.Text = CStr(clsCalc.Vmax(CDbl(txbGang3.Text)))
                 Else
                     txbVmax3.Text = ""
@@ -262,9 +268,9 @@ Partial Public Class BikeDesigner
             Else
                 txbGesueb3.Text = ""
             End If
-            If txbGang4.Text <> "" AndAlso txbPrimaer.Text <> "" AndAlso txbSekundaer.Text <> "" Then
+            If IsNumeric(txbGang4.Text) AndAlso txbGang4.Text <> "0" AndAlso IsNumeric(txbPrimaer.Text) AndAlso txbSekundaer.Text <> "" Then
                 txbGesueb4.Text = clsCalc.Gesamtuebersetzung(CDbl(txbGang4.Text))
-                If txbRadumfang.Text <> "" AndAlso txbMaxdrehzahl.Text <> "" Then
+                If IsNumeric(txbRadumfang.Text) AndAlso IsNumeric(txbMaxdrehzahl.Text) Then
                     txbVmax4.Text = CStr(clsCalc.Vmax(CDbl(txbGang4.Text)))
                 Else
                     txbVmax4.Text = ""
@@ -272,9 +278,9 @@ Partial Public Class BikeDesigner
             Else
                 txbGesueb4.Text = ""
             End If
-            If txbGang5.Text <> "" AndAlso txbPrimaer.Text <> "" AndAlso txbSekundaer.Text <> "" Then
+            If IsNumeric(txbGang5.Text) AndAlso txbGang5.Text <> "0" AndAlso IsNumeric(txbPrimaer.Text) AndAlso txbSekundaer.Text <> "" Then
                 txbGesueb5.Text = clsCalc.Gesamtuebersetzung(CDbl(txbGang5.Text))
-                If txbRadumfang.Text <> "" AndAlso txbMaxdrehzahl.Text <> "" Then
+                If IsNumeric(txbRadumfang.Text) AndAlso IsNumeric(txbMaxdrehzahl.Text) Then
                     txbVmax5.Text = CStr(clsCalc.Vmax(CDbl(txbGang5.Text)))
                 Else
                     txbVmax5.Text = ""
@@ -282,9 +288,9 @@ Partial Public Class BikeDesigner
             Else
                 txbGesueb5.Text = ""
             End If
-            If txbGang6.Text <> "" AndAlso txbPrimaer.Text <> "" AndAlso txbSekundaer.Text <> "" Then
+            If IsNumeric(txbGang6.Text) AndAlso txbGang6.Text <> "0" AndAlso IsNumeric(txbPrimaer.Text) AndAlso txbSekundaer.Text <> "" Then
                 txbGesueb6.Text = clsCalc.Gesamtuebersetzung(CDbl(txbGang6.Text))
-                If txbRadumfang.Text <> "" AndAlso txbMaxdrehzahl.Text <> "" Then
+                If IsNumeric(txbRadumfang.Text) AndAlso IsNumeric(txbMaxdrehzahl.Text) Then
                     txbVmax6.Text = CStr(clsCalc.Vmax(CDbl(txbGang6.Text)))
                 Else
                     txbVmax6.Text = ""
@@ -307,9 +313,9 @@ Partial Public Class BikeDesigner
             ' written.
             txbSekundaer.Text = clsCalc.Sekundaeruebersetzung
             clsCalc.Sekund = txbSekundaer.Text
-            If txbGang1.Text <> "" AndAlso txbPrimaer.Text <> "" AndAlso txbSekundaer.Text <> "" Then
+            If IsNumeric(txbGang1.Text) AndAlso txbGang1.Text <> "0" AndAlso IsNumeric(txbPrimaer.Text) AndAlso txbSekundaer.Text <> "" Then
                 txbGesueb1.Text = clsCalc.Gesamtuebersetzung(CDbl(txbGang1.Text))
-                If txbRadumfang.Text <> "" AndAlso txbMaxdrehzahl.Text <> "" Then
+                If IsNumeric(txbRadumfang.Text) AndAlso IsNumeric(txbMaxdrehzahl.Text) Then
                     txbVmax1.Text = CStr(clsCalc.Vmax(CDbl(txbGang1.Text)))
                 Else
                     txbVmax1.Text = ""
@@ -317,9 +323,9 @@ Partial Public Class BikeDesigner
             Else
                 txbGesueb1.Text = ""
             End If
-            If txbGang2.Text <> "" AndAlso txbPrimaer.Text <> "" AndAlso txbSekundaer.Text <> "" Then
+            If IsNumeric(txbGang2.Text) AndAlso txbGang2.Text <> "0" AndAlso IsNumeric(txbPrimaer.Text) AndAlso txbSekundaer.Text <> "" Then
                 txbGesueb2.Text = clsCalc.Gesamtuebersetzung(CDbl(txbGang2.Text))
-                If txbRadumfang.Text <> "" AndAlso txbMaxdrehzahl.Text <> "" Then
+                If IsNumeric(txbRadumfang.Text) AndAlso IsNumeric(txbMaxdrehzahl.Text) Then
                     txbVmax2.Text = CStr(clsCalc.Vmax(CDbl(txbGang2.Text)))
                 Else
                     txbVmax2.Text = ""
@@ -327,9 +333,9 @@ Partial Public Class BikeDesigner
             Else
                 txbGesueb2.Text = ""
             End If
-            If txbGang3.Text <> "" AndAlso txbPrimaer.Text <> "" AndAlso txbSekundaer.Text <> "" Then
+            If IsNumeric(txbGang3.Text) AndAlso txbGang3.Text <> "0" AndAlso IsNumeric(txbPrimaer.Text) AndAlso txbSekundaer.Text <> "" Then
                 txbGesueb3.Text = clsCalc.Gesamtuebersetzung(CDbl(txbGang3.Text))
-                If txbRadumfang.Text <> "" AndAlso txbMaxdrehzahl.Text <> "" Then
+                If IsNumeric(txbRadumfang.Text) AndAlso IsNumeric(txbMaxdrehzahl.Text) Then
                     txbVmax3.Text = CStr(clsCalc.Vmax(CDbl(txbGang3.Text)))
                 Else
                     txbVmax3.Text = ""
@@ -337,9 +343,9 @@ Partial Public Class BikeDesigner
             Else
                 txbGesueb3.Text = ""
             End If
-            If txbGang4.Text <> "" AndAlso txbPrimaer.Text <> "" AndAlso txbSekundaer.Text <> "" Then
+            If IsNumeric(txbGang4.Text) AndAlso txbGang4.Text <> "0" AndAlso IsNumeric(txbPrimaer.Text) AndAlso txbSekundaer.Text <> "" Then
                 txbGesueb4.Text = clsCalc.Gesamtuebersetzung(CDbl(txbGang4.Text))
-                If txbRadumfang.Text <> "" AndAlso txbMaxdrehzahl.Text <> "" Then
+                If IsNumeric(txbRadumfang.Text) AndAlso IsNumeric(txbMaxdrehzahl.Text) Then
                     txbVmax4.Text = CStr(clsCalc.Vmax(CDbl(txbGang4.Text)))
                 Else
                     txbVmax4.Text = ""
@@ -347,9 +353,9 @@ Partial Public Class BikeDesigner
             Else
                 txbGesueb4.Text = ""
             End If
-            If txbGang5.Text <> "" AndAlso txbPrimaer.Text <> "" AndAlso txbSekundaer.Text <> "" Then
+            If IsNumeric(txbGang5.Text) AndAlso txbGang5.Text <> "0" AndAlso IsNumeric(txbPrimaer.Text) AndAlso txbSekundaer.Text <> "" Then
                 txbGesueb5.Text = clsCalc.Gesamtuebersetzung(CDbl(txbGang5.Text))
-                If txbRadumfang.Text <> "" AndAlso txbMaxdrehzahl.Text <> "" Then
+                If IsNumeric(txbRadumfang.Text) AndAlso IsNumeric(txbMaxdrehzahl.Text) Then
                     txbVmax5.Text = CStr(clsCalc.Vmax(CDbl(txbGang5.Text)))
                 Else
                     txbVmax5.Text = ""
@@ -357,9 +363,9 @@ Partial Public Class BikeDesigner
             Else
                 txbGesueb5.Text = ""
             End If
-            If txbGang6.Text <> "" AndAlso txbPrimaer.Text <> "" AndAlso txbSekundaer.Text <> "" Then
+            If IsNumeric(txbGang6.Text) AndAlso txbGang6.Text <> "0" AndAlso IsNumeric(txbPrimaer.Text) AndAlso txbSekundaer.Text <> "" Then
                 txbGesueb6.Text = clsCalc.Gesamtuebersetzung(CDbl(txbGang6.Text))
-                If txbRadumfang.Text <> "" AndAlso txbMaxdrehzahl.Text <> "" Then
+                If IsNumeric(txbRadumfang.Text) AndAlso IsNumeric(txbMaxdrehzahl.Text) Then
                     txbVmax6.Text = CStr(clsCalc.Vmax(CDbl(txbGang6.Text)))
                 Else
                     txbVmax6.Text = ""

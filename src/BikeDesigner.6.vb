@@ -18,17 +18,17 @@ Partial Public Class BikeDesigner
     ''' </summary>
     Private Sub txbSekundaer_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txbSekundaer.TextChanged
 
-        ' Only the empty string is tested. Text made of spaces, or text that is not a number,
-        ' still reaches clsCalc. When the gear, primary or secondary box is empty, only the ratio
-        ' box is cleared and txbVmax1 keeps its previous text.
-        If Not txbGang1.Text = "" Then
-            If (Not txbPrimaer.Text = "") Then
+        ' A box whose text is not a number counts as empty, and so does a gear of "0". When the
+        ' gear, primary or secondary box is empty, only the ratio box is cleared and txbVmax1
+        ' keeps its previous text.
+        If IsNumeric(txbGang1.Text) AndAlso Not txbGang1.Text = "0" Then
+            If IsNumeric(txbPrimaer.Text) Then
                 If (Not txbSekundaer.Text = "") Then
                     ' The ratio is written before the circumference and engine speed checks. It
                     ' therefore shows even when the top speed box below is blanked.
                     txbGesueb1.Text = clsCalc.Gesamtuebersetzung(txbGang1.Text)
-                    If Not txbRadumfang.Text = "" Then
-                        If Not txbMaxdrehzahl.Text = "" Then
+                    If IsNumeric(txbRadumfang.Text) Then
+                        If IsNumeric(txbMaxdrehzahl.Text) Then
                             txbVmax1.Text = clsCalc.Vmax(txbGang1.Text)
                         Else
                             txbVmax1.Text = ""
@@ -48,12 +48,12 @@ Partial Public Class BikeDesigner
 
         ' Gear 2 gets the same checks as gear 1. The six blocks differ only in their box numbers,
         ' so a change to one block has to be made in all six.
-        If Not txbGang2.Text = "" Then
-            If (Not txbPrimaer.Text = "") Then
+        If IsNumeric(txbGang2.Text) AndAlso Not txbGang2.Text = "0" Then
+            If IsNumeric(txbPrimaer.Text) Then
                 If (Not txbSekundaer.Text = "") Then
                     txbGesueb2.Text = clsCalc.Gesamtuebersetzung(txbGang2.Text)
-                    If Not txbRadumfang.Text = "" Then
-                        If Not txbMaxdrehzahl.Text = "" Then
+                    If IsNumeric(txbRadumfang.Text) Then
+                        If IsNumeric(txbMaxdrehzahl.Text) Then
                             txbVmax2.Text = clsCalc.Vmax(txbGang2.Text)
                         Else
                             txbVmax2.Text = ""
@@ -72,12 +72,12 @@ Partial Public Class BikeDesigner
         End If
 
         ' Gear 3, same rules as gear 1.
-        If Not txbGang3.Text = "" Then
-            If (Not txbPrimaer.Text = "") Then
+        If IsNumeric(txbGang3.Text) AndAlso Not txbGang3.Text = "0" Then
+            If IsNumeric(txbPrimaer.Text) Then
                 If (Not txbSekundaer.Text = "") Then
                     txbGesueb3.Text = clsCalc.Gesamtuebersetzung(txbGang3.Text)
-                    If Not txbRadumfang.Text = "" Then
-                        If Not txbMaxdrehzahl.Text = "" Then
+                    If IsNumeric(txbRadumfang.Text) Then
+                        If IsNumeric(txbMaxdrehzahl.Text) Then
                             txbVmax3.Text = clsCalc.Vmax(txbGang3.Text)
                         Else
                             txbVmax3.Text = ""
@@ -96,12 +96,12 @@ Partial Public Class BikeDesigner
         End If
 
         ' Gear 4, same rules as gear 1.
-        If Not txbGang4.Text = "" Then
-            If (Not txbPrimaer.Text = "") Then
+        If IsNumeric(txbGang4.Text) AndAlso Not txbGang4.Text = "0" Then
+            If IsNumeric(txbPrimaer.Text) Then
                 If (Not txbSekundaer.Text = "") Then
                     txbGesueb4.Text = clsCalc.Gesamtuebersetzung(txbGang4.Text)
-                    If Not txbRadumfang.Text = "" Then
-                        If Not txbMaxdrehzahl.Text = "" Then
+                    If IsNumeric(txbRadumfang.Text) Then
+                        If IsNumeric(txbMaxdrehzahl.Text) Then
                             txbVmax4.Text = clsCalc.Vmax(txbGang4.Text)
                         Else
                             txbVmax4.Text = ""
@@ -120,12 +120,12 @@ Partial Public Class BikeDesigner
         End If
 
         ' Gear 5, same rules as gear 1.
-        If Not txbGang5.Text = "" Then
-            If (Not txbPrimaer.Text = "") Then
+        If IsNumeric(txbGang5.Text) AndAlso Not txbGang5.Text = "0" Then
+            If IsNumeric(txbPrimaer.Text) Then
                 If (Not txbSekundaer.Text = "") Then
                     txbGesueb5.Text = clsCalc.Gesamtuebersetzung(txbGang5.Text)
-                    If Not txbRadumfang.Text = "" Then
-                        If Not txbMaxdrehzahl.Text = "" Then
+                    If IsNumeric(txbRadumfang.Text) Then
+                        If IsNumeric(txbMaxdrehzahl.Text) Then
                             txbVmax5.Text = clsCalc.Vmax(txbGang5.Text)
                         Else
                             txbVmax5.Text = ""
@@ -144,12 +144,12 @@ Partial Public Class BikeDesigner
         End If
 
         ' Gear 6, same rules as gear 1.
-        If Not txbGang6.Text = "" Then
-            If (Not txbPrimaer.Text = "") Then
+        If IsNumeric(txbGang6.Text) AndAlso Not txbGang6.Text = "0" Then
+            If IsNumeric(txbPrimaer.Text) Then
                 If (Not txbSekundaer.Text = "") Then
                     txbGesueb6.Text = clsCalc.Gesamtuebersetzung(txbGang6.Text)
-                    If Not txbRadumfang.Text = "" Then
-                        If Not txbMaxdrehzahl.Text = "" Then
+                    If IsNumeric(txbRadumfang.Text) Then
+                        If IsNumeric(txbMaxdrehzahl.Text) Then
                             txbVmax6.Text = clsCalc.Vmax(txbGang6.Text)
                         Else
                             txbVmax6.Text = ""
@@ -189,11 +189,11 @@ Partial Public Class BikeDesigner
             ' Only the top speeds are refreshed here, because the overall ratios come from the
             ' drive and gear ratios alone. If any input is empty, nothing is cleared and the old
             ' top speed stays.
-            If Not txbGang1.Text = "" Then
-                If Not txbPrimaer.Text = "" Then
+            If IsNumeric(txbGang1.Text) AndAlso Not txbGang1.Text = "0" Then
+                If IsNumeric(txbPrimaer.Text) Then
                     If Not txbSekundaer.Text = "" Then
-                        If Not txbRadumfang.Text = "" Then
-                            If Not txbMaxdrehzahl.Text = "" Then
+                        If IsNumeric(txbRadumfang.Text) Then
+                            If IsNumeric(txbMaxdrehzahl.Text) Then
                                 txbVmax1.Text = clsCalc.Vmax(txbGang1.Text)
                             End If
                         End If
@@ -201,11 +201,11 @@ Partial Public Class BikeDesigner
                 End If
             End If
 
-            If Not txbGang2.Text = "" Then
-                If Not txbPrimaer.Text = "" Then
+            If IsNumeric(txbGang2.Text) AndAlso Not txbGang2.Text = "0" Then
+                If IsNumeric(txbPrimaer.Text) Then
                     If Not txbSekundaer.Text = "" Then
-                        If Not txbRadumfang.Text = "" Then
-                            If Not txbMaxdrehzahl.Text = "" Then
+                        If IsNumeric(txbRadumfang.Text) Then
+                            If IsNumeric(txbMaxdrehzahl.Text) Then
                                 txbVmax2.Text = clsCalc.Vmax(txbGang2.Text)
                             End If
                         End If
@@ -213,11 +213,11 @@ Partial Public Class BikeDesigner
                 End If
             End If
 
-            If Not txbGang3.Text = "" Then
-                If Not txbPrimaer.Text = "" Then
+            If IsNumeric(txbGang3.Text) AndAlso Not txbGang3.Text = "0" Then
+                If IsNumeric(txbPrimaer.Text) Then
                     If Not txbSekundaer.Text = "" Then
-                        If Not txbRadumfang.Text = "" Then
-                            If Not txbMaxdrehzahl.Text = "" Then
+                        If IsNumeric(txbRadumfang.Text) Then
+                            If IsNumeric(txbMaxdrehzahl.Text) Then
                                 txbVmax3.Text = clsCalc.Vmax(txbGang3.Text)
                             End If
                         End If
@@ -225,11 +225,11 @@ Partial Public Class BikeDesigner
                 End If
             End If
 
-            If Not txbGang4.Text = "" Then
-                If Not txbPrimaer.Text = "" Then
+            If IsNumeric(txbGang4.Text) AndAlso Not txbGang4.Text = "0" Then
+                If IsNumeric(txbPrimaer.Text) Then
                     If Not txbSekundaer.Text = "" Then
-                        If Not txbRadumfang.Text = "" Then
-                            If Not txbMaxdrehzahl.Text = "" Then
+                        If IsNumeric(txbRadumfang.Text) Then
+                            If IsNumeric(txbMaxdrehzahl.Text) Then
                                 txbVmax4.Text = clsCalc.Vmax(txbGang4.Text)
                             End If
                         End If
@@ -237,11 +237,11 @@ Partial Public Class BikeDesigner
                 End If
             End If
 
-            If Not txbGang5.Text = "" Then
-                If Not txbPrimaer.Text = "" Then
+            If IsNumeric(txbGang5.Text) AndAlso Not txbGang5.Text = "0" Then
+                If IsNumeric(txbPrimaer.Text) Then
                     If Not txbSekundaer.Text = "" Then
-                        If Not txbRadumfang.Text = "" Then
-                            If Not txbMaxdrehzahl.Text = "" Then
+                        If IsNumeric(txbRadumfang.Text) Then
+                            If IsNumeric(txbMaxdrehzahl.Text) Then
                                 txbVmax5.Text = clsCalc.Vmax(txbGang5.Text)
                             End If
                         End If
@@ -249,11 +249,11 @@ Partial Public Class BikeDesigner
                 End If
             End If
 
-            If Not txbGang6.Text = "" Then
-                If Not txbPrimaer.Text = "" Then
+            If IsNumeric(txbGang6.Text) AndAlso Not txbGang6.Text = "0" Then
+                If IsNumeric(txbPrimaer.Text) Then
                     If Not txbSekundaer.Text = "" Then
-                        If Not txbRadumfang.Text = "" Then
-                            If Not txbMaxdrehzahl.Text = "" Then
+                        If IsNumeric(txbRadumfang.Text) Then
+                            If IsNumeric(txbMaxdrehzahl.Text) Then
                                 txbVmax6.Text = clsCalc.Vmax(txbGang6.Text)
                             End If
                         End If
@@ -285,11 +285,11 @@ Partial Public Class BikeDesigner
 
         ' The same guard is used for all six gears. If any input is empty, the old top speed text
         ' stays and nothing is cleared, unlike in txbSekundaer_TextChanged.
-        If Not txbGang1.Text = "" Then
-            If Not txbPrimaer.Text = "" Then
+        If IsNumeric(txbGang1.Text) AndAlso Not txbGang1.Text = "0" Then
+            If IsNumeric(txbPrimaer.Text) Then
                 If Not txbSekundaer.Text = "" Then
-                    If Not txbRadumfang.Text = "" Then
-                        If Not txbMaxdrehzahl.Text = "" Then
+                    If IsNumeric(txbRadumfang.Text) Then
+                        If IsNumeric(txbMaxdrehzahl.Text) Then
                             txbVmax1.Text = clsCalc.Vmax(txbGang1.Text)
                         End If
                     End If
@@ -297,11 +297,11 @@ Partial Public Class BikeDesigner
             End If
         End If
 
-        If Not txbGang2.Text = "" Then
-            If Not txbPrimaer.Text = "" Then
+        If IsNumeric(txbGang2.Text) AndAlso Not txbGang2.Text = "0" Then
+            If IsNumeric(txbPrimaer.Text) Then
                 If Not txbSekundaer.Text = "" Then
-                    If Not txbRadumfang.Text = "" Then
-                        If Not txbMaxdrehzahl.Text = "" Then
+                    If IsNumeric(txbRadumfang.Text) Then
+                        If IsNumeric(txbMaxdrehzahl.Text) Then
                             txbVmax2.Text = clsCalc.Vmax(txbGang2.Text)
                         End If
                     End If
@@ -309,11 +309,11 @@ Partial Public Class BikeDesigner
             End If
         End If
 
-        If Not txbGang3.Text = "" Then
-            If Not txbPrimaer.Text = "" Then
+        If IsNumeric(txbGang3.Text) AndAlso Not txbGang3.Text = "0" Then
+            If IsNumeric(txbPrimaer.Text) Then
                 If Not txbSekundaer.Text = "" Then
-                    If Not txbRadumfang.Text = "" Then
-                        If Not txbMaxdrehzahl.Text = "" Then
+                    If IsNumeric(txbRadumfang.Text) Then
+                        If IsNumeric(txbMaxdrehzahl.Text) Then
                             txbVmax3.Text = clsCalc.Vmax(txbGang3.Text)
                         End If
                     End If
@@ -321,11 +321,11 @@ Partial Public Class BikeDesigner
             End If
         End If
 
-        If Not txbGang4.Text = "" Then
-            If Not txbPrimaer.Text = "" Then
+        If IsNumeric(txbGang4.Text) AndAlso Not txbGang4.Text = "0" Then
+            If IsNumeric(txbPrimaer.Text) Then
                 If Not txbSekundaer.Text = "" Then
-                    If Not txbRadumfang.Text = "" Then
-                        If Not txbMaxdrehzahl.Text = "" Then
+                    If IsNumeric(txbRadumfang.Text) Then
+                        If IsNumeric(txbMaxdrehzahl.Text) Then
                             txbVmax4.Text = clsCalc.Vmax(txbGang4.Text)
                         End If
                     End If
@@ -333,11 +333,11 @@ Partial Public Class BikeDesigner
             End If
         End If
 
-        If Not txbGang5.Text = "" Then
-            If Not txbPrimaer.Text = "" Then
+        If IsNumeric(txbGang5.Text) AndAlso Not txbGang5.Text = "0" Then
+            If IsNumeric(txbPrimaer.Text) Then
                 If Not txbSekundaer.Text = "" Then
-                    If Not txbRadumfang.Text = "" Then
-                        If Not txbMaxdrehzahl.Text = "" Then
+                    If IsNumeric(txbRadumfang.Text) Then
+                        If IsNumeric(txbMaxdrehzahl.Text) Then
                             txbVmax5.Text = clsCalc.Vmax(txbGang5.Text)
                         End If
                     End If
@@ -345,11 +345,11 @@ Partial Public Class BikeDesigner
             End If
         End If
 
-        If Not txbGang6.Text = "" Then
-            If Not txbPrimaer.Text = "" Then
+        If IsNumeric(txbGang6.Text) AndAlso Not txbGang6.Text = "0" Then
+            If IsNumeric(txbPrimaer.Text) Then
                 If Not txbSekundaer.Text = "" Then
-                    If Not txbRadumfang.Text = "" Then
-                        If Not txbMaxdrehzahl.Text = "" Then
+                    If IsNumeric(txbRadumfang.Text) Then
+                        If IsNumeric(txbMaxdrehzahl.Text) Then
                             txbVmax6.Text = clsCalc.Vmax(txbGang6.Text)
                         End If
                     End If
@@ -374,11 +374,11 @@ Partial Public Class BikeDesigner
 
         ' Only the top speeds change. The overall ratios do not depend on the tyre, so the ratio
         ' boxes are left as they are.
-        If Not txbGang1.Text = "" Then
-            If Not txbPrimaer.Text = "" Then
+        If IsNumeric(txbGang1.Text) AndAlso Not txbGang1.Text = "0" Then
+            If IsNumeric(txbPrimaer.Text) Then
                 If Not txbSekundaer.Text = "" Then
-                    If Not txbRadumfang.Text = "" Then
-                        If Not txbMaxdrehzahl.Text = "" Then
+                    If IsNumeric(txbRadumfang.Text) Then
+                        If IsNumeric(txbMaxdrehzahl.Text) Then
                             txbVmax1.Text = clsCalc.Vmax(txbGang1.Text)
                         End If
                     End If
@@ -386,11 +386,11 @@ Partial Public Class BikeDesigner
             End If
         End If
 
-        If Not txbGang2.Text = "" Then
-            If Not txbPrimaer.Text = "" Then
+        If IsNumeric(txbGang2.Text) AndAlso Not txbGang2.Text = "0" Then
+            If IsNumeric(txbPrimaer.Text) Then
                 If Not txbSekundaer.Text = "" Then
-                    If Not txbRadumfang.Text = "" Then
-                        If Not txbMaxdrehzahl.Text = "" Then
+                    If IsNumeric(txbRadumfang.Text) Then
+                        If IsNumeric(txbMaxdrehzahl.Text) Then
                             txbVmax2.Text = clsCalc.Vmax(txbGang2.Text)
                         End If
                     End If
@@ -398,11 +398,11 @@ Partial Public Class BikeDesigner
             End If
         End If
 
-        If Not txbGang3.Text = "" Then
-            If Not txbPrimaer.Text = "" Then
+        If IsNumeric(txbGang3.Text) AndAlso Not txbGang3.Text = "0" Then
+            If IsNumeric(txbPrimaer.Text) Then
                 If Not txbSekundaer.Text = "" Then
-                    If Not txbRadumfang.Text = "" Then
-                        If Not txbMaxdrehzahl.Text = "" Then
+                    If IsNumeric(txbRadumfang.Text) Then
+                        If IsNumeric(txbMaxdrehzahl.Text) Then
                             txbVmax3.Text = clsCalc.Vmax(txbGang3.Text)
                         End If
                     End If
@@ -410,11 +410,11 @@ Partial Public Class BikeDesigner
             End If
         End If
 
-        If Not txbGang4.Text = "" Then
-            If Not txbPrimaer.Text = "" Then
+        If IsNumeric(txbGang4.Text) AndAlso Not txbGang4.Text = "0" Then
+            If IsNumeric(txbPrimaer.Text) Then
                 If Not txbSekundaer.Text = "" Then
-                    If Not txbRadumfang.Text = "" Then
-                        If Not txbMaxdrehzahl.Text = "" Then
+                    If IsNumeric(txbRadumfang.Text) Then
+                        If IsNumeric(txbMaxdrehzahl.Text) Then
                             txbVmax4.Text = clsCalc.Vmax(txbGang4.Text)
                         End If
                     End If
@@ -422,11 +422,11 @@ Partial Public Class BikeDesigner
             End If
         End If
 
-        If Not txbGang5.Text = "" Then
-            If Not txbPrimaer.Text = "" Then
+        If IsNumeric(txbGang5.Text) AndAlso Not txbGang5.Text = "0" Then
+            If IsNumeric(txbPrimaer.Text) Then
                 If Not txbSekundaer.Text = "" Then
-                    If Not txbRadumfang.Text = "" Then
-                        If Not txbMaxdrehzahl.Text = "" Then
+                    If IsNumeric(txbRadumfang.Text) Then
+                        If IsNumeric(txbMaxdrehzahl.Text) Then
                             txbVmax5.Text = clsCalc.Vmax(txbGang5.Text)
                         End If
                     End If
@@ -434,11 +434,11 @@ Partial Public Class BikeDesigner
             End If
         End If
 
-        If Not txbGang6.Text = "" Then
-            If Not txbPrimaer.Text = "" Then
+        If IsNumeric(txbGang6.Text) AndAlso Not txbGang6.Text = "0" Then
+            If IsNumeric(txbPrimaer.Text) Then
                 If Not txbSekundaer.Text = "" Then
-                    If Not txbRadumfang.Text = "" Then
-                        If Not txbMaxdrehzahl.Text = "" Then
+                    If IsNumeric(txbRadumfang.Text) Then
+                        If IsNumeric(txbMaxdrehzahl.Text) Then
                             txbVmax6.Text = clsCalc.Vmax(txbGang6.Text)
                         End If
                     End If
@@ -462,11 +462,11 @@ Partial Public Class BikeDesigner
         End If
 
         ' Only the top speeds change. If an input is empty, the old text stays.
-        If Not txbGang1.Text = "" Then
-            If Not txbPrimaer.Text = "" Then
+        If IsNumeric(txbGang1.Text) AndAlso Not txbGang1.Text = "0" Then
+            If IsNumeric(txbPrimaer.Text) Then
                 If Not txbSekundaer.Text = "" Then
-                    If Not txbRadumfang.Text = "" Then
-                        If Not txbMaxdrehzahl.Text = "" Then
+                    If IsNumeric(txbRadumfang.Text) Then
+                        If IsNumeric(txbMaxdrehzahl.Text) Then
                             txbVmax1.Text = clsCalc.Vmax(txbGang1.Text)
                         End If
                     End If
@@ -474,11 +474,11 @@ Partial Public Class BikeDesigner
             End If
         End If
 
-        If Not txbGang2.Text = "" Then
-            If Not txbPrimaer.Text = "" Then
+        If IsNumeric(txbGang2.Text) AndAlso Not txbGang2.Text = "0" Then
+            If IsNumeric(txbPrimaer.Text) Then
                 If Not txbSekundaer.Text = "" Then
-                    If Not txbRadumfang.Text = "" Then
-                        If Not txbMaxdrehzahl.Text = "" Then
+                    If IsNumeric(txbRadumfang.Text) Then
+                        If IsNumeric(txbMaxdrehzahl.Text) Then
                             txbVmax2.Text = clsCalc.Vmax(txbGang2.Text)
                         End If
                     End If
@@ -486,11 +486,11 @@ Partial Public Class BikeDesigner
             End If
         End If
 
-        If Not txbGang3.Text = "" Then
-            If Not txbPrimaer.Text = "" Then
+        If IsNumeric(txbGang3.Text) AndAlso Not txbGang3.Text = "0" Then
+            If IsNumeric(txbPrimaer.Text) Then
                 If Not txbSekundaer.Text = "" Then
-                    If Not txbRadumfang.Text = "" Then
-                        If Not txbMaxdrehzahl.Text = "" Then
+                    If IsNumeric(txbRadumfang.Text) Then
+                        If IsNumeric(txbMaxdrehzahl.Text) Then
                             txbVmax3.Text = clsCalc.Vmax(txbGang3.Text)
                         End If
                     End If
@@ -498,11 +498,11 @@ Partial Public Class BikeDesigner
             End If
         End If
 
-        If Not txbGang4.Text = "" Then
-            If Not txbPrimaer.Text = "" Then
+        If IsNumeric(txbGang4.Text) AndAlso Not txbGang4.Text = "0" Then
+            If IsNumeric(txbPrimaer.Text) Then
                 If Not txbSekundaer.Text = "" Then
-                    If Not txbRadumfang.Text = "" Then
-                        If Not txbMaxdrehzahl.Text = "" Then
+                    If IsNumeric(txbRadumfang.Text) Then
+                        If IsNumeric(txbMaxdrehzahl.Text) Then
                             txbVmax4.Text = clsCalc.Vmax(txbGang4.Text)
                         End If
                     End If
@@ -510,11 +510,11 @@ Partial Public Class BikeDesigner
             End If
         End If
 
-        If Not txbGang5.Text = "" Then
-            If Not txbPrimaer.Text = "" Then
+        If IsNumeric(txbGang5.Text) AndAlso Not txbGang5.Text = "0" Then
+            If IsNumeric(txbPrimaer.Text) Then
                 If Not txbSekundaer.Text = "" Then
-                    If Not txbRadumfang.Text = "" Then
-                        If Not txbMaxdrehzahl.Text = "" Then
+                    If IsNumeric(txbRadumfang.Text) Then
+                        If IsNumeric(txbMaxdrehzahl.Text) Then
                             txbVmax5.Text = clsCalc.Vmax(txbGang5.Text)
                         End If
                     End If
@@ -522,11 +522,11 @@ Partial Public Class BikeDesigner
             End If
         End If
 
-        If Not txbGang6.Text = "" Then
-            If Not txbPrimaer.Text = "" Then
+        If IsNumeric(txbGang6.Text) AndAlso Not txbGang6.Text = "0" Then
+            If IsNumeric(txbPrimaer.Text) Then
                 If Not txbSekundaer.Text = "" Then
-                    If Not txbRadumfang.Text = "" Then
-                        If Not txbMaxdrehzahl.Text = "" Then
+                    If IsNumeric(txbRadumfang.Text) Then
+                        If IsNumeric(txbMaxdrehzahl.Text) Then
                             txbVmax6.Text = clsCalc.Vmax(txbGang6.Text)
                         End If
                     End If

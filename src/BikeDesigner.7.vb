@@ -4,7 +4,7 @@ Partial Public Class BikeDesigner
     ''' <summary>
     ''' Vmax is passed only the gear ratio, so the new circumference is stored in clsCalc before any
     ''' speed is worked out again. A field that is now blank leaves the speeds shown earlier in
-    ''' place; only the gear handlers clear them.
+    ''' place; only the gear and primary-ratio handlers clear them.
     ''' </summary>
     Private Sub txbRadumfang_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txbRadumfang.TextChanged
         clsCalc.Radumf = txbRadumfang.Text
@@ -12,28 +12,28 @@ Partial Public Class BikeDesigner
 
         ' Each gear is checked on its own, so gears left blank are skipped and the others still
         ' get a speed.
-        If txbGang1.Text <> "" AndAlso txbPrimaer.Text <> "" AndAlso
-            txbSekundaer.Text <> "" AndAlso txbRadumfang.Text <> "" AndAlso txbMaxdrehzahl.Text <> "" Then
+        If IsNumeric(txbGang1.Text) AndAlso txbGang1.Text <> "0" AndAlso IsNumeric(txbPrimaer.Text) AndAlso
+            txbSekundaer.Text <> "" AndAlso IsNumeric(txbRadumfang.Text) AndAlso IsNumeric(txbMaxdrehzahl.Text) Then
             txbVmax1.Text = clsCalc.Vmax(CDbl(txbGang1.Text))
         End If
-        If txbGang2.Text <> "" AndAlso txbPrimaer.Text <> "" AndAlso
-            txbSekundaer.Text <> "" AndAlso txbRadumfang.Text <> "" AndAlso txbMaxdrehzahl.Text <> "" Then
+        If IsNumeric(txbGang2.Text) AndAlso txbGang2.Text <> "0" AndAlso IsNumeric(txbPrimaer.Text) AndAlso
+            txbSekundaer.Text <> "" AndAlso IsNumeric(txbRadumfang.Text) AndAlso IsNumeric(txbMaxdrehzahl.Text) Then
             txbVmax2.Text = clsCalc.Vmax(CDbl(txbGang2.Text))
         End If
-        If txbGang3.Text <> "" AndAlso txbPrimaer.Text <> "" AndAlso
-            txbSekundaer.Text <> "" AndAlso txbRadumfang.Text <> "" AndAlso txbMaxdrehzahl.Text <> "" Then
+        If IsNumeric(txbGang3.Text) AndAlso txbGang3.Text <> "0" AndAlso IsNumeric(txbPrimaer.Text) AndAlso
+            txbSekundaer.Text <> "" AndAlso IsNumeric(txbRadumfang.Text) AndAlso IsNumeric(txbMaxdrehzahl.Text) Then
             txbVmax3.Text = clsCalc.Vmax(CDbl(txbGang3.Text))
         End If
-        If txbGang4.Text <> "" AndAlso txbPrimaer.Text <> "" AndAlso
-            txbSekundaer.Text <> "" AndAlso txbRadumfang.Text <> "" AndAlso txbMaxdrehzahl.Text <> "" Then
+        If IsNumeric(txbGang4.Text) AndAlso txbGang4.Text <> "0" AndAlso IsNumeric(txbPrimaer.Text) AndAlso
+            txbSekundaer.Text <> "" AndAlso IsNumeric(txbRadumfang.Text) AndAlso IsNumeric(txbMaxdrehzahl.Text) Then
             txbVmax4.Text = clsCalc.Vmax(CDbl(txbGang4.Text))
         End If
-        If txbGang5.Text <> "" AndAlso txbPrimaer.Text <> "" AndAlso
-            txbSekundaer.Text <> "" AndAlso txbRadumfang.Text <> "" AndAlso txbMaxdrehzahl.Text <> "" Then
+        If IsNumeric(txbGang5.Text) AndAlso txbGang5.Text <> "0" AndAlso IsNumeric(txbPrimaer.Text) AndAlso
+            txbSekundaer.Text <> "" AndAlso IsNumeric(txbRadumfang.Text) AndAlso IsNumeric(txbMaxdrehzahl.Text) Then
             txbVmax5.Text = clsCalc.Vmax(CDbl(txbGang5.Text))
         End If
-        If txbGang6.Text <> "" AndAlso txbPrimaer.Text <> "" AndAlso
-            txbSekundaer.Text <> "" AndAlso txbRadumfang.Text <> "" AndAlso txbMaxdrehzahl.Text <> "" Then
+        If IsNumeric(txbGang6.Text) AndAlso txbGang6.Text <> "0" AndAlso IsNumeric(txbPrimaer.Text) AndAlso
+            txbSekundaer.Text <> "" AndAlso IsNumeric(txbRadumfang.Text) AndAlso IsNumeric(txbMaxdrehzahl.Text) Then
             txbVmax6.Text = clsCalc.Vmax(CDbl(txbGang6.Text))
         End If
     End Sub
@@ -72,12 +72,12 @@ Partial Public Class BikeDesigner
     Private Sub txbGang1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txbGang1.TextChanged
         ' The text "0" counts as no gear here, so both outputs for this gear are blanked. Primary
         ' and secondary must be present because they go into the overall ratio.
-        If txbGang1.Text <> "" And txbGang1.Text <> "0" And txbPrimaer.Text <> "" And txbSekundaer.Text <> "" Then
+        If IsNumeric(txbGang1.Text) And txbGang1.Text <> "0" And IsNumeric(txbPrimaer.Text) And txbSekundaer.Text <> "" Then
             txbGesueb1.Text = clsCalc.Gesamtuebersetzung(CDbl(txbGang1.Text))
             ' A speed also needs the circumference and the maximum engine speed. Without them only
             ' the overall ratio is shown and the old speed is cleared, so it cannot stay next to a
             ' new ratio.
-            If txbRadumfang.Text <> "" And txbMaxdrehzahl.Text <> "" Then
+            If IsNumeric(txbRadumfang.Text) And IsNumeric(txbMaxdrehzahl.Text) Then
                 txbVmax1.Text = clsCalc.Vmax(CDbl(txbGang1.Text))
             Else
                 txbVmax1.Text = ""
@@ -91,9 +91,9 @@ Partial Public Class BikeDesigner
     End Sub
 
     Private Sub txbGang2_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txbGang2.TextChanged
-        If txbGang2.Text <> "" And txbGang2.Text <> "0" And txbPrimaer.Text <> "" And txbSekundaer.Text <> "" Then
+        If IsNumeric(txbGang2.Text) And txbGang2.Text <> "0" And IsNumeric(txbPrimaer.Text) And txbSekundaer.Text <> "" Then
             txbGesueb2.Text = clsCalc.Gesamtuebersetzung(CDbl(txbGang2.Text))
-            If txbRadumfang.Text <> "" And txbMaxdrehzahl.Text <> "" Then
+            If IsNumeric(txbRadumfang.Text) And IsNumeric(txbMaxdrehzahl.Text) Then
                 txbVmax2.Text = clsCalc.Vmax(CDbl(txbGang2.Text))
             Else
                 txbVmax2.Text = ""
@@ -106,9 +106,9 @@ Partial Public Class BikeDesigner
     End Sub
 
     Private Sub txbGang3_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txbGang3.TextChanged
-        If txbGang3.Text <> "" And txbGang3.Text <> "0" And txbPrimaer.Text <> "" And txbSekundaer.Text <> "" Then
+        If IsNumeric(txbGang3.Text) And txbGang3.Text <> "0" And IsNumeric(txbPrimaer.Text) And txbSekundaer.Text <> "" Then
             txbGesueb3.Text = clsCalc.Gesamtuebersetzung(CDbl(txbGang3.Text))
-            If txbRadumfang.Text <> "" And txbMaxdrehzahl.Text <> "" Then
+            If IsNumeric(txbRadumfang.Text) And IsNumeric(txbMaxdrehzahl.Text) Then
                 txbVmax3.Text = clsCalc.Vmax(CDbl(txbGang3.Text))
             Else
                 txbVmax3.Text = ""
@@ -120,9 +120,9 @@ Partial Public Class BikeDesigner
     End Sub
 
     Private Sub txbGang4_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txbGang4.TextChanged
-        If txbGang4.Text <> "" And txbGang4.Text <> "0" And txbPrimaer.Text <> "" And txbSekundaer.Text <> "" Then
+        If IsNumeric(txbGang4.Text) And txbGang4.Text <> "0" And IsNumeric(txbPrimaer.Text) And txbSekundaer.Text <> "" Then
             txbGesueb4.Text = clsCalc.Gesamtuebersetzung(CDbl(txbGang4.Text))
-            If txbRadumfang.Text <> "" And txbMaxdrehzahl.Text <> "" Then
+            If IsNumeric(txbRadumfang.Text) And IsNumeric(txbMaxdrehzahl.Text) Then
                 txbVmax4.Text = clsCalc.Vmax(CDbl(txbGang4.Text))
             Else
                 txbVmax4.Text = ""
@@ -134,9 +134,9 @@ Partial Public Class BikeDesigner
     End Sub
 
     Private Sub txbGang5_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txbGang5.TextChanged
-        If txbGang5.Text <> "" And txbGang5.Text <> "0" And txbPrimaer.Text <> "" And txbSekundaer.Text <> "" Then
+        If IsNumeric(txbGang5.Text) And txbGang5.Text <> "0" And IsNumeric(txbPrimaer.Text) And txbSekundaer.Text <> "" Then
             txbGesueb5.Text = clsCalc.Gesamtuebersetzung(CDbl(txbGang5.Text))
-            If txbRadumfang.Text <> "" And txbMaxdrehzahl.Text <> "" Then
+            If IsNumeric(txbRadumfang.Text) And IsNumeric(txbMaxdrehzahl.Text) Then
                 txbVmax5.Text = clsCalc.Vmax(CDbl(txbGang5.Text))
             Else
                 txbVmax5.Text = ""
@@ -148,9 +148,9 @@ Partial Public Class BikeDesigner
     End Sub
 
     Private Sub txbGang6_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txbGang6.TextChanged
-        If txbGang6.Text <> "" And txbGang6.Text <> "0" And txbPrimaer.Text <> "" And txbSekundaer.Text <> "" Then
+        If IsNumeric(txbGang6.Text) And txbGang6.Text <> "0" And IsNumeric(txbPrimaer.Text) And txbSekundaer.Text <> "" Then
             txbGesueb6.Text = clsCalc.Gesamtuebersetzung(CDbl(txbGang6.Text))
-            If txbRadumfang.Text <> "" And txbMaxdrehzahl.Text <> "" Then
+            If IsNumeric(txbRadumfang.Text) And IsNumeric(txbMaxdrehzahl.Text) Then
                 txbVmax6.Text = clsCalc.Vmax(CDbl(txbGang6.Text))
             Else
                 txbVmax6.Text = ""
@@ -169,28 +169,28 @@ Partial Public Class BikeDesigner
         'Maxdrehzahl als Definition
         clsCalc.Maxdz = txbMaxdrehzahl.Text
 
-        If txbGang1.Text <> "" AndAlso txbPrimaer.Text <> "" AndAlso
-            txbSekundaer.Text <> "" AndAlso txbRadumfang.Text <> "" AndAlso txbMaxdrehzahl.Text <> "" Then
+        If IsNumeric(txbGang1.Text) AndAlso txbGang1.Text <> "0" AndAlso IsNumeric(txbPrimaer.Text) AndAlso
+            txbSekundaer.Text <> "" AndAlso IsNumeric(txbRadumfang.Text) AndAlso IsNumeric(txbMaxdrehzahl.Text) Then
             txbVmax1.Text = clsCalc.Vmax(CDbl(txbGang1.Text))
         End If
-        If txbGang2.Text <> "" AndAlso txbPrimaer.Text <> "" AndAlso
-            txbSekundaer.Text <> "" AndAlso txbRadumfang.Text <> "" AndAlso txbMaxdrehzahl.Text <> "" Then
+        If IsNumeric(txbGang2.Text) AndAlso txbGang2.Text <> "0" AndAlso IsNumeric(txbPrimaer.Text) AndAlso
+            txbSekundaer.Text <> "" AndAlso IsNumeric(txbRadumfang.Text) AndAlso IsNumeric(txbMaxdrehzahl.Text) Then
             txbVmax2.Text = clsCalc.Vmax(CDbl(txbGang2.Text))
         End If
-        If txbGang3.Text <> "" AndAlso txbPrimaer.Text <> "" AndAlso
-            txbSekundaer.Text <> "" AndAlso txbRadumfang.Text <> "" AndAlso txbMaxdrehzahl.Text <> "" Then
+        If IsNumeric(txbGang3.Text) AndAlso txbGang3.Text <> "0" AndAlso IsNumeric(txbPrimaer.Text) AndAlso
+            txbSekundaer.Text <> "" AndAlso IsNumeric(txbRadumfang.Text) AndAlso IsNumeric(txbMaxdrehzahl.Text) Then
             txbVmax3.Text = clsCalc.Vmax(CDbl(txbGang3.Text))
         End If
-        If txbGang4.Text <> "" AndAlso txbPrimaer.Text <> "" AndAlso
-            txbSekundaer.Text <> "" AndAlso txbRadumfang.Text <> "" AndAlso txbMaxdrehzahl.Text <> "" Then
+        If IsNumeric(txbGang4.Text) AndAlso txbGang4.Text <> "0" AndAlso IsNumeric(txbPrimaer.Text) AndAlso
+            txbSekundaer.Text <> "" AndAlso IsNumeric(txbRadumfang.Text) AndAlso IsNumeric(txbMaxdrehzahl.Text) Then
             txbVmax4.Text = clsCalc.Vmax(CDbl(txbGang4.Text))
         End If
-        If txbGang5.Text <> "" AndAlso txbPrimaer.Text <> "" AndAlso
-            txbSekundaer.Text <> "" AndAlso txbRadumfang.Text <> "" AndAlso txbMaxdrehzahl.Text <> "" Then
+        If IsNumeric(txbGang5.Text) AndAlso txbGang5.Text <> "0" AndAlso IsNumeric(txbPrimaer.Text) AndAlso
+            txbSekundaer.Text <> "" AndAlso IsNumeric(txbRadumfang.Text) AndAlso IsNumeric(txbMaxdrehzahl.Text) Then
             txbVmax5.Text = clsCalc.Vmax(CDbl(txbGang5.Text))
         End If
-        If txbGang6.Text <> "" AndAlso txbPrimaer.Text <> "" AndAlso
-            txbSekundaer.Text <> "" AndAlso txbRadumfang.Text <> "" AndAlso txbMaxdrehzahl.Text <> "" Then
+        If IsNumeric(txbGang6.Text) AndAlso txbGang6.Text <> "0" AndAlso IsNumeric(txbPrimaer.Text) AndAlso
+            txbSekundaer.Text <> "" AndAlso IsNumeric(txbRadumfang.Text) AndAlso IsNumeric(txbMaxdrehzahl.Text) Then
             txbVmax6.Text = clsCalc.Vmax(CDbl(txbGang6.Text))
         End If
 

@@ -49,7 +49,10 @@ Partial Public Class BikeDesigner
         diagrammerstellung.InterpolationMode = Drawing2D.InterpolationMode.HighQualityBicubic ' Vordefinierte Einstellung, sorgt für hochwertige Interpolation
 
         'Zeichnung erster Gang
-        If Not txbVmax1.Text = "" And Not txbVmax1.Text = "0" And Not txbMaxdrehzahl.Text = "" And Not txbNenndrehzahl.Text = "" Then
+        If Not txbVmax1.Text = "" And Not txbVmax1.Text = "0" And IsNumeric(txbMaxdrehzahl.Text) And
+            IsNumeric(txbNenndrehzahl.Text) And IsNumeric(txbPrimaer.Text) And IsNumeric(txbRadumfang.Text) Then
+            ' Vnenn reads the primary ratio and the circumference, which may be blank while a
+            ' speed box still shows an earlier value, so they are checked too.
             ' Pixel rows count one speed unit each, measured upward from the baseline at 395.
             ' For example, a Vmax of 120 gives y = 275. Any value above 395 lands above the
             ' top edge.
@@ -72,7 +75,8 @@ Partial Public Class BikeDesigner
 
 
         'Zeichnung zweiter Gang
-        If Not txbVmax2.Text = "" And Not txbVmax2.Text = "0" And Not txbMaxdrehzahl.Text = "" And Not txbNenndrehzahl.Text = "" Then
+        If Not txbVmax2.Text = "" And Not txbVmax2.Text = "0" And IsNumeric(txbMaxdrehzahl.Text) And
+            IsNumeric(txbNenndrehzahl.Text) And IsNumeric(txbPrimaer.Text) And IsNumeric(txbRadumfang.Text) Then
             y2 = 395 - CInt(txbVmax2.Text) \ 1
             x2Nenn = 395 - CInt(clsCalc.Vnenn(txbGang2.Text, txbNenndrehzahl.Text)) \ 1
 
@@ -80,7 +84,7 @@ Partial Public Class BikeDesigner
             x2Max = 5 + CInt((34 * CDbl(txbMaxdrehzahl.Text) / 1000)) \ 1
 
             'Wenn 2. Gang unmittelbar nach 1. Gang, dann x1 sonst x=5
-            If Not txbGang1.Text = "0" And Not txbGang1.Text = "" Then
+            If Not txbGang1.Text = "0" And IsNumeric(txbGang1.Text) Then
                 ' This overwrites xpo1 with the x position of clsCalc.Schaltdrehzahl(gang2,
                 ' gang1) and pairs it with x1Nenn. The second-gear line therefore starts at
                 ' first gear's rated-speed height, so the first-gear block must run before
@@ -94,7 +98,8 @@ Partial Public Class BikeDesigner
         End If
 
         'Zeichnung dritter Gang
-        If Not txbVmax3.Text = "" And Not txbVmax3.Text = "0" And Not txbMaxdrehzahl.Text = "" And Not txbNenndrehzahl.Text = "" Then
+        If Not txbVmax3.Text = "" And Not txbVmax3.Text = "0" And IsNumeric(txbMaxdrehzahl.Text) And
+            IsNumeric(txbNenndrehzahl.Text) And IsNumeric(txbPrimaer.Text) And IsNumeric(txbRadumfang.Text) Then
             y3 = 395 - CInt(txbVmax3.Text) \ 1
             x3Nenn = 395 - CInt(clsCalc.Vnenn(txbGang3.Text, txbNenndrehzahl.Text)) \ 1
 
@@ -102,7 +107,7 @@ Partial Public Class BikeDesigner
             x3Max = 5 + CInt((34 * CDbl(txbMaxdrehzahl.Text) / 1000)) \ 1
 
             'Wenn 3. Gang unmittelbar nach 2. Gang, dann x2Max
-            If Not txbGang2.Text = "0" And Not txbGang2.Text = "" Then
+            If Not txbGang2.Text = "0" And IsNumeric(txbGang2.Text) Then
                 ' Same pattern as second gear: the start point reuses x2Nenn from the block
                 ' above, so the blocks must stay in gear order.
                 xpo2 = 5 + CInt(34 * clsCalc.Schaltdrehzahl(txbGang3.Text, txbGang2.Text) / 1000) \ 1
@@ -114,7 +119,8 @@ Partial Public Class BikeDesigner
         End If
 
         'Zeichnung 4.Gang
-        If Not txbVmax4.Text = "" And Not txbVmax4.Text = "0" And Not txbMaxdrehzahl.Text = "" And Not txbNenndrehzahl.Text = "" Then
+        If Not txbVmax4.Text = "" And Not txbVmax4.Text = "0" And IsNumeric(txbMaxdrehzahl.Text) And
+            IsNumeric(txbNenndrehzahl.Text) And IsNumeric(txbPrimaer.Text) And IsNumeric(txbRadumfang.Text) Then
             y4 = 395 - CInt(txbVmax4.Text) \ 1
             x4Nenn = 395 - CInt(clsCalc.Vnenn(txbGang4.Text, txbNenndrehzahl.Text)) \ 1
 
@@ -122,7 +128,7 @@ Partial Public Class BikeDesigner
             x4Max = 5 + CInt((34 * CDbl(txbMaxdrehzahl.Text) / 1000)) \ 1
 
             'Wenn 4. Gang unmittelbar nach 3. Gang, dann x3Max
-            If Not txbGang3.Text = "0" And Not txbVmax3.Text = "" Then
+            If Not txbGang3.Text = "0" And IsNumeric(txbGang3.Text) Then
                 xpo3 = 5 + CInt(34 * clsCalc.Schaltdrehzahl(txbGang4.Text, txbGang3.Text) / 1000) \ 1
                 diagrammerstellung.DrawLine(New Pen(Color.Magenta), xpo3, x3Nenn, xpo4, x4Nenn)
             Else
@@ -132,7 +138,8 @@ Partial Public Class BikeDesigner
         End If
 
         'Zeichnung 5.Gang
-        If Not txbVmax5.Text = "" And Not txbVmax5.Text = "0" And Not txbMaxdrehzahl.Text = "" And Not txbNenndrehzahl.Text = "" Then
+        If Not txbVmax5.Text = "" And Not txbVmax5.Text = "0" And IsNumeric(txbMaxdrehzahl.Text) And
+            IsNumeric(txbNenndrehzahl.Text) And IsNumeric(txbPrimaer.Text) And IsNumeric(txbRadumfang.Text) Then
             y5 = 395 - CInt(txbVmax5.Text) \ 1
             x5Nenn = 395 - CInt(clsCalc.Vnenn(txbGang5.Text, txbNenndrehzahl.Text)) \ 1
 
@@ -140,7 +147,7 @@ Partial Public Class BikeDesigner
             x5Max = 5 + CInt((34 * CDbl(txbMaxdrehzahl.Text) / 1000)) \ 1
 
             'Wenn 5. Gang unmittelbar nach 4. Gang, dann x4Max
-            If Not txbGang4.Text = "0" And Not txbGang4.Text = "" Then
+            If Not txbGang4.Text = "0" And IsNumeric(txbGang4.Text) Then
                 xpo4 = 5 + CInt(34 * clsCalc.Schaltdrehzahl(txbGang5.Text, txbGang4.Text) / 1000) \ 1
                 diagrammerstellung.DrawLine(New Pen(Color.Brown), xpo4, x4Nenn, xpo5, x5Nenn)
             Else
@@ -152,7 +159,8 @@ Partial Public Class BikeDesigner
         End If
 
         'Zeichnung 6.Gang
-        If Not txbVmax6.Text = "" And Not txbVmax6.Text = "0" And Not txbMaxdrehzahl.Text = "" And Not txbNenndrehzahl.Text = "" Then
+        If Not txbVmax6.Text = "" And Not txbVmax6.Text = "0" And IsNumeric(txbMaxdrehzahl.Text) And
+            IsNumeric(txbNenndrehzahl.Text) And IsNumeric(txbPrimaer.Text) And IsNumeric(txbRadumfang.Text) Then
             y6 = 395 - CInt(txbVmax6.Text) \ 1
             x6Nenn = 395 - CInt(clsCalc.Vnenn(txbGang6.Text, txbNenndrehzahl.Text)) \ 1
 
@@ -160,16 +168,17 @@ Partial Public Class BikeDesigner
             x6Max = 5 + CInt((34 * CDbl(txbMaxdrehzahl.Text) / 1000)) \ 1
 
             'Wenn 6.Gang unmittelbar nach 5. Gang, dann x5Max
-            If Not txbGang5.Text = "0" And Not txbVmax5.Text = "" Then
+            If Not txbGang5.Text = "0" And IsNumeric(txbGang5.Text) Then
                 xpo5 = 5 + CInt(34 * clsCalc.Schaltdrehzahl(txbGang6.Text, txbGang5.Text) / 1000) \ 1
-                diagrammerstellung.DrawLine(New Pen(Color.HotPink), xpo5, x5Nenn, x6Max, y6)
+                diagrammerstellung.DrawLine(New Pen(Color.HotPink), xpo5, x5Nenn, xpo6, x6Nenn)
             Else
-                diagrammerstellung.DrawLine(New Pen(Color.HotPink), 5, 395, x6Max, y6)
+                diagrammerstellung.DrawLine(New Pen(Color.HotPink), 5, 395, xpo6, x6Nenn)
             End If
+            diagrammerstellung.DrawLine(New Pen(Color.Black), xpo6, x6Nenn, x6Max, y6)
         End If
 
         'Zeichnet Rechteck Maxdrehzahl
-        If Not txbMaxdrehzahl.Text = "" Then
+        If IsNumeric(txbMaxdrehzahl.Text) Then
             ' The band is only drawn while the button is selected. Clicking the button
             ' redraws.
             If ckbMaxDrehzahl.Selected Then
@@ -188,14 +197,14 @@ Partial Public Class BikeDesigner
         End If
 
         'Zeichnet Rechteck Nenndrehzahl
-        If Not txbNenndrehzahl.Text = "" Then
+        If IsNumeric(txbNenndrehzahl.Text) Then
             If ckbNenndrehzahl.Selected Then
                 Dim xNenndz, xPlus As Integer
                 Dim ColorNenn As Color = Color.FromArgb(30, 0, 255, 0)
                 Dim brushNenn As New SolidBrush(ColorNenn)
 
                 xPlus = 5 + CInt((34 * CDbl(txbNenndrehzahl.Text) / 1000)) \ 1
-                If Not txbMaxdrehzahl.Text = "" Then
+                If IsNumeric(txbMaxdrehzahl.Text) Then
                     ' The width reduces to (max x − rated x), so this band stops where the max
                     ' band starts. For example, 8000 and 10000 rpm give a left edge of 277 and
                     ' a width of 68.

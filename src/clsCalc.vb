@@ -1,6 +1,6 @@
 ''' <summary>
 ''' Inputs are kept as strings and parsed on every call, so an empty or non-numeric value makes any
-''' calculation that reads it throw. Only Reifenumfang checks for empty text first.
+''' calculation that reads it throw. Only Reifenumfang checks first that its inputs are numbers.
 ''' </summary>
 Public Class clsCalc
     Private Kettenrad As String
@@ -147,11 +147,11 @@ Public Class clsCalc
     ''' <summary>
     ''' Circumference in mm from width in mm, aspect ratio in percent and rim diameter in inches. A
     ''' 180/55 tyre on a 17 inch rim gives pi * (180 * 0.55 * 2 + 17 * 25.4) = 1978.58. Returns 0 if
-    ''' any of the three is empty, and the result is not stored in Radumfang.
+    ''' any of the three is not a number, and the result is not stored in Radumfang.
     ''' </summary>
     Public Function Reifenumfang() As Double
 
-        If Not (Raddurchmesser = "") AndAlso Not (Reifenbreite = "") AndAlso Not (Reifenquerschnitt = "") Then
+        If IsNumeric(Raddurchmesser) AndAlso IsNumeric(Reifenbreite) AndAlso IsNumeric(Reifenquerschnitt) Then
             ' Format and CDbl both use the current culture, so the round trip only rounds to two
             ' places.
             Reifenumfang = CDbl(Format(3.141592653589793 * ((CDbl(Reifenbreite) * (CDbl(Reifenquerschnitt) / 100) * 2) + CDbl(Raddurchmesser) * 25.4), "0.00"))

@@ -32,6 +32,39 @@ Public Class TransmissionTests
     End Sub
 
     <Fact>
+    Public Sub AGearThatIsNoNumberOrZeroStaysBlankWhateverElseChanges()
+        Using form = StartForm()
+            TypeSetup(form, SixGears)
+            form.txbGang2.Text = ","
+            form.txbGang3.Text = " "
+            form.txbGang5.Text = "0"
+            form.txbPrimaer.Text = "2"
+            form.cboKettenrad.SelectedItem = CShort(42)
+            form.txbReifenbreite.Text = "190"
+            ClickOn(form.ckbRadumfang)
+            form.txbRadumfang.Text = "2000"
+            form.txbMaxdrehzahl.Text = "9000"
+            ClickOn(form.btnLenkgeometrie)
+            ClickOn(form.btnUebersetzung)
+            Assert.Equal({"14", "", "", "6,44", "", "4,48"}, Texts(RatioBoxes(form)))
+            Assert.Equal({"77,14", "", "", "167,7", "", "241,07"}, Texts(SpeedBoxes(form)))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ClearingThePrimaryRatioClearsEveryRatioAndSpeed()
+        Using form = StartForm()
+            TypeSetup(form, SixGears)
+            form.txbPrimaer.Text = ""
+            Assert.All(Texts(RatioBoxes(form)), Sub(text) Assert.Equal("", text))
+            Assert.All(Texts(SpeedBoxes(form)), Sub(text) Assert.Equal("", text))
+            ' Redrawing the chart now finds no speed to draw.
+            form.txbNenndrehzahl.Text = "7000"
+            Assert.False(HasPixel(CType(form.pbDiagramm.Image, Bitmap), Color.Red, 5, 240))
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub TheTyreGivesTheCircumferenceUnlessItIsTypedByHand()
         Using form = StartForm()
             TypeSetup(form, "1,5")
@@ -72,6 +105,22 @@ Public Class TransmissionTests
             ' Between rated (x 277) and maximum speed (x 345) lies the green band, right of it the red one.
             Assert.Equal(Color.FromArgb(225, 255, 225), Opaque(chart.GetPixel(300, 20)))
             Assert.Equal(Color.FromArgb(255, 125, 125), Opaque(chart.GetPixel(400, 20)))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub EveryGearLineTurnsBlackFromTheRatedToTheMaximumSpeed()
+        Using form = StartForm()
+            TypeSetup(form, SixGears)
+            ClickOn(form.ckbNenndrehzahl)
+            ClickOn(form.ckbMaxDrehzahl)
+            Dim chart As Bitmap = CType(form.pbDiagramm.Image, Bitmap)
+            ' Rated speed 8000 lies at x 277, maximum speed 10000 at x 345.
+            For Each gearColour In {Color.Red, Color.DeepSkyBlue, Color.Green, Color.Magenta, Color.Brown, Color.HotPink}
+                Assert.False(HasPixel(chart, gearColour, 280, 345), gearColour.Name & " line runs past the rated speed")
+            Next
+            ' Sixth gear's black part runs from 258,79 km/h (y 136) to 323,49 km/h (y 72); x 311 is its middle.
+            Assert.True(Enumerable.Range(100, 9).Any(Function(y) chart.GetPixel(311, y).ToArgb = Color.Black.ToArgb))
         End Using
     End Sub
 
