@@ -218,8 +218,11 @@ Partial Public Class BikeDesigner
             End If
         End If
         ' The bitmap is assigned only once it is complete, so the picture box never shows a
-        ' half-drawn diagram.
+        ' half-drawn diagram. The bitmap it replaces is released.
+        diagrammerstellung.Dispose()
+        Dim altesBild As Image = pbDiagramm.Image
         pbDiagramm.Image = image
+        If altesBild IsNot Nothing Then altesBild.Dispose()
     End Sub
 
     ' Übergabe an Diagrammzeichnung
@@ -296,8 +299,8 @@ Partial Public Class BikeDesigner
                 clsDatareader.Kommentar = txbKommentar.Text
                 ' Every property must be assigned before saving() is called.
                 clsDatareader.saving()
-                .Dispose()
             End If
+            .Dispose()
         End With
     End Sub
 
@@ -353,8 +356,8 @@ Partial Public Class BikeDesigner
                         txbRadumfang.ReadOnly = False
                         txbRadumfang.BackColor = Color.White
                 End Select
-                .Dispose()
             End If
+            .Dispose()
         End With
     End Sub
 

@@ -71,9 +71,12 @@ Public Class clsPrint
           .Width = 700
           .Height = 700
           If .ShowDialog = DialogResult.OK Then pd.Print()
+          .Dispose()
         End With
       End If
+      .Dispose()
     End With
+    pd.Dispose()
   End Sub
 
   ''' <summary>
@@ -172,8 +175,6 @@ Public Class clsPrint
     ' At 7 pt the text is about 7/72 inch, roughly 10 units, high. That just fits this line above
     ' the one at 1100.
     e.Graphics.DrawString("Datei: " & filenm, New Font("Arial", 7, FontStyle.Regular), Brushes.Black, 70, 1090)
-
-    e.Graphics.Dispose()
   End Sub
 
   Property Filename() As String
