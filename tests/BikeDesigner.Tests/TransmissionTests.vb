@@ -21,23 +21,16 @@ Public Class TransmissionTests
     End Sub
 
     <Fact>
-    Public Sub AnEmptyOrZeroGearClearsItsResults()
+    Public Sub AnEmptyZeroOrUnreadableGearStaysBlankWhateverElseChanges()
         Using form = StartForm()
             TypeSetup(form, SixGears)
             form.txbGang2.Text = ""
+            form.txbGang3.Text = ","
             form.txbGang5.Text = "0"
-            Assert.Equal({"11,468", "", "6,422", "5,275", "", "3,67"}, Texts(RatioBoxes(form)))
-            Assert.Equal({"103,52", "", "184,85", "225,04", "", "323,49"}, Texts(SpeedBoxes(form)))
-        End Using
-    End Sub
+            form.txbGang6.Text = " "
+            Assert.Equal({"11,468", "", "", "5,275", "", ""}, Texts(RatioBoxes(form)))
+            Assert.Equal({"103,52", "", "", "225,04", "", ""}, Texts(SpeedBoxes(form)))
 
-    <Fact>
-    Public Sub AGearThatIsNoNumberOrZeroStaysBlankWhateverElseChanges()
-        Using form = StartForm()
-            TypeSetup(form, SixGears)
-            form.txbGang2.Text = ","
-            form.txbGang3.Text = " "
-            form.txbGang5.Text = "0"
             form.txbPrimaer.Text = "2"
             form.cboKettenrad.SelectedItem = CShort(42)
             form.txbReifenbreite.Text = "190"
@@ -46,8 +39,8 @@ Public Class TransmissionTests
             form.txbMaxdrehzahl.Text = "9000"
             ClickOn(form.btnLenkgeometrie)
             ClickOn(form.btnUebersetzung)
-            Assert.Equal({"14", "", "", "6,44", "", "4,48"}, Texts(RatioBoxes(form)))
-            Assert.Equal({"77,14", "", "", "167,7", "", "241,07"}, Texts(SpeedBoxes(form)))
+            Assert.Equal({"14", "", "", "6,44", "", ""}, Texts(RatioBoxes(form)))
+            Assert.Equal({"77,14", "", "", "167,7", "", ""}, Texts(SpeedBoxes(form)))
         End Using
     End Sub
 
