@@ -5,16 +5,16 @@ Partial Public Class BikeDesigner
 
     Private Sub HoverButtonBand1_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles HoverButtonBand1.MouseDown
         ReleaseCapture()
-        ' WM_NCLBUTTONDOWN with wParam 2 (HTCAPTION) makes Windows treat the press as a press
+        ' WM_NCLBUTTONDOWN with wParam HTCAPTION makes Windows treat the press as a press
         ' on the title bar, so dragging this control moves the whole form. ReleaseCapture must
         ' come first, or the control keeps the mouse capture and the move does not start.
-        SendMessage(Me.Handle, WM_NCLBUTTONDOWN, 2, 0)
+        SendMessage(Me.Handle, WM_NCLBUTTONDOWN, HTCAPTION, 0)
     End Sub
 
     Private Sub pnlLogo_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles pnlLogo.MouseDown
         ReleaseCapture()
         ' Same drag as on the button band, so the logo panel also moves the form.
-        SendMessage(Me.Handle, WM_NCLBUTTONDOWN, 2, 0)
+        SendMessage(Me.Handle, WM_NCLBUTTONDOWN, HTCAPTION, 0)
     End Sub
 
     Private Sub btnMinimize_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnMinimize.Click

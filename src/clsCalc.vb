@@ -154,7 +154,7 @@ Public Class clsCalc
         If IsNumeric(Raddurchmesser) AndAlso IsNumeric(Reifenbreite) AndAlso IsNumeric(Reifenquerschnitt) Then
             ' Format and CDbl both use the current culture, so the round trip only rounds to two
             ' places.
-            Reifenumfang = CDbl(Format(3.141592653589793 * ((CDbl(Reifenbreite) * (CDbl(Reifenquerschnitt) / 100) * 2) + CDbl(Raddurchmesser) * 25.4), "0.00"))
+            Reifenumfang = CDbl(Format(Math.PI * ((CDbl(Reifenbreite) * (CDbl(Reifenquerschnitt) / 100) * 2) + CDbl(Raddurchmesser) * 25.4), "0.00"))
         End If
 
     End Function
