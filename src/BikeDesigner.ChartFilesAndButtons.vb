@@ -10,7 +10,7 @@ Partial Public Class BikeDesigner
     Public Sub Diagrammraster()
         'Variablen mit Deklarierung
         Dim image As New Bitmap(570, 400)
-        Dim x1Nenn, x1Max, x2Nenn, x2Max, x3Nenn, x3Max, x4Nenn, x4Max, x5Nenn, x5Max, x6Nenn, x6Max, xpo1, xpo2, xpo3, xpo4, xpo5, xpo6, i As Integer
+        Dim y1Nenn, x1Max, y2Nenn, x2Max, y3Nenn, x3Max, y4Nenn, x4Max, y5Nenn, x5Max, y6Nenn, x6Max, xpo1, xpo2, xpo3, xpo4, xpo5, xpo6, i As Integer
         Dim y1, y2, y3, y4, y5, y6 As Integer
 
         Dim diagrammerstellung As Graphics = Graphics.FromImage(image)
@@ -56,104 +56,103 @@ Partial Public Class BikeDesigner
             ' Pixel rows count one speed unit each, measured upward from the baseline at 395.
             ' For example, a Vmax of 120 gives y = 275. Any value above 395 lands above the
             ' top edge.
-            y1 = 395 - CInt(txbVmax1.Text) \ 1
-            ' Despite the name, x1Nenn holds a vertical pixel position: the first-gear speed
-            ' at rated rpm.
-            x1Nenn = 395 - CInt(clsCalc.Vnenn(txbGang1.Text, txbNenndrehzahl.Text)) \ 1
+            y1 = 395 - CInt(txbVmax1.Text)
+            ' y1Nenn is the height of the first-gear speed at rated rpm.
+            y1Nenn = 395 - CInt(clsCalc.Vnenn(txbGang1.Text, txbNenndrehzahl.Text))
 
             ' The x axis uses 34 pixels per 1000 rpm, starting at the left axis at 5. For
             ' example, 8000 rpm gives 5 + 272 = 277. The visible width therefore covers about
             ' 16,470 rpm.
-            xpo1 = 5 + CInt((34 * CDbl(txbNenndrehzahl.Text) / 1000)) \ 1
-            x1Max = 5 + CInt((34 * CDbl(txbMaxdrehzahl.Text) / 1000)) \ 1
+            xpo1 = 5 + CInt(34 * CDbl(txbNenndrehzahl.Text) / 1000)
+            x1Max = 5 + CInt(34 * CDbl(txbMaxdrehzahl.Text) / 1000)
 
             ' The coloured segment runs from the origin (0 rpm, speed 0) to the rated point.
             ' The black segment then continues from there to max rpm at Vmax.
-            diagrammerstellung.DrawLine(New Pen(Color.Red), 5, 395, xpo1, x1Nenn)
-            diagrammerstellung.DrawLine(New Pen(Color.Black), xpo1, x1Nenn, x1Max, y1)
+            diagrammerstellung.DrawLine(New Pen(Color.Red), 5, 395, xpo1, y1Nenn)
+            diagrammerstellung.DrawLine(New Pen(Color.Black), xpo1, y1Nenn, x1Max, y1)
         End If
 
 
         'Zeichnung zweiter Gang
         If Not txbVmax2.Text = "" And Not txbVmax2.Text = "0" And IsNumeric(txbMaxdrehzahl.Text) And
             IsNumeric(txbNenndrehzahl.Text) And IsNumeric(txbPrimaer.Text) And IsNumeric(txbRadumfang.Text) Then
-            y2 = 395 - CInt(txbVmax2.Text) \ 1
-            x2Nenn = 395 - CInt(clsCalc.Vnenn(txbGang2.Text, txbNenndrehzahl.Text)) \ 1
+            y2 = 395 - CInt(txbVmax2.Text)
+            y2Nenn = 395 - CInt(clsCalc.Vnenn(txbGang2.Text, txbNenndrehzahl.Text))
 
-            xpo2 = 5 + CInt((34 * CDbl(txbNenndrehzahl.Text) / 1000)) \ 1
-            x2Max = 5 + CInt((34 * CDbl(txbMaxdrehzahl.Text) / 1000)) \ 1
+            xpo2 = 5 + CInt(34 * CDbl(txbNenndrehzahl.Text) / 1000)
+            x2Max = 5 + CInt(34 * CDbl(txbMaxdrehzahl.Text) / 1000)
 
             'Wenn 2. Gang unmittelbar nach 1. Gang, dann x1 sonst x=5
             If Not txbGang1.Text = "0" And IsNumeric(txbGang1.Text) Then
                 ' This overwrites xpo1 with the x position of clsCalc.Schaltdrehzahl(gang2,
-                ' gang1) and pairs it with x1Nenn. The second-gear line therefore starts at
+                ' gang1) and pairs it with y1Nenn. The second-gear line therefore starts at
                 ' first gear's rated-speed height, so the first-gear block must run before
                 ' this one.
-                xpo1 = 5 + CInt(34 * clsCalc.Schaltdrehzahl(txbGang2.Text, txbGang1.Text) / 1000) \ 1
-                diagrammerstellung.DrawLine(New Pen(Color.DeepSkyBlue), xpo1, x1Nenn, xpo2, x2Nenn)
+                xpo1 = 5 + CInt(34 * clsCalc.Schaltdrehzahl(txbGang2.Text, txbGang1.Text) / 1000)
+                diagrammerstellung.DrawLine(New Pen(Color.DeepSkyBlue), xpo1, y1Nenn, xpo2, y2Nenn)
             Else
-                diagrammerstellung.DrawLine(New Pen(Color.DeepSkyBlue), 5, 395, xpo2, x2Nenn)
+                diagrammerstellung.DrawLine(New Pen(Color.DeepSkyBlue), 5, 395, xpo2, y2Nenn)
             End If
-            diagrammerstellung.DrawLine(New Pen(Color.Black), xpo2, x2Nenn, x2Max, y2)
+            diagrammerstellung.DrawLine(New Pen(Color.Black), xpo2, y2Nenn, x2Max, y2)
         End If
 
         'Zeichnung dritter Gang
         If Not txbVmax3.Text = "" And Not txbVmax3.Text = "0" And IsNumeric(txbMaxdrehzahl.Text) And
             IsNumeric(txbNenndrehzahl.Text) And IsNumeric(txbPrimaer.Text) And IsNumeric(txbRadumfang.Text) Then
-            y3 = 395 - CInt(txbVmax3.Text) \ 1
-            x3Nenn = 395 - CInt(clsCalc.Vnenn(txbGang3.Text, txbNenndrehzahl.Text)) \ 1
+            y3 = 395 - CInt(txbVmax3.Text)
+            y3Nenn = 395 - CInt(clsCalc.Vnenn(txbGang3.Text, txbNenndrehzahl.Text))
 
-            xpo3 = 5 + CInt((34 * CDbl(txbNenndrehzahl.Text) / 1000)) \ 1
-            x3Max = 5 + CInt((34 * CDbl(txbMaxdrehzahl.Text) / 1000)) \ 1
+            xpo3 = 5 + CInt(34 * CDbl(txbNenndrehzahl.Text) / 1000)
+            x3Max = 5 + CInt(34 * CDbl(txbMaxdrehzahl.Text) / 1000)
 
             'Wenn 3. Gang unmittelbar nach 2. Gang, dann x2Max
             If Not txbGang2.Text = "0" And IsNumeric(txbGang2.Text) Then
-                ' Same pattern as second gear: the start point reuses x2Nenn from the block
+                ' Same pattern as second gear: the start point reuses y2Nenn from the block
                 ' above, so the blocks must stay in gear order.
-                xpo2 = 5 + CInt(34 * clsCalc.Schaltdrehzahl(txbGang3.Text, txbGang2.Text) / 1000) \ 1
-                diagrammerstellung.DrawLine(New Pen(Color.Green), xpo2, x2Nenn, xpo3, x3Nenn)
+                xpo2 = 5 + CInt(34 * clsCalc.Schaltdrehzahl(txbGang3.Text, txbGang2.Text) / 1000)
+                diagrammerstellung.DrawLine(New Pen(Color.Green), xpo2, y2Nenn, xpo3, y3Nenn)
             Else
-                diagrammerstellung.DrawLine(New Pen(Color.Green), 5, 395, xpo3, x3Nenn)
+                diagrammerstellung.DrawLine(New Pen(Color.Green), 5, 395, xpo3, y3Nenn)
             End If
-            diagrammerstellung.DrawLine(New Pen(Color.Black), xpo3, x3Nenn, x3Max, y3)
+            diagrammerstellung.DrawLine(New Pen(Color.Black), xpo3, y3Nenn, x3Max, y3)
         End If
 
         'Zeichnung 4.Gang
         If Not txbVmax4.Text = "" And Not txbVmax4.Text = "0" And IsNumeric(txbMaxdrehzahl.Text) And
             IsNumeric(txbNenndrehzahl.Text) And IsNumeric(txbPrimaer.Text) And IsNumeric(txbRadumfang.Text) Then
-            y4 = 395 - CInt(txbVmax4.Text) \ 1
-            x4Nenn = 395 - CInt(clsCalc.Vnenn(txbGang4.Text, txbNenndrehzahl.Text)) \ 1
+            y4 = 395 - CInt(txbVmax4.Text)
+            y4Nenn = 395 - CInt(clsCalc.Vnenn(txbGang4.Text, txbNenndrehzahl.Text))
 
-            xpo4 = 5 + CInt((34 * CDbl(txbNenndrehzahl.Text) / 1000)) \ 1
-            x4Max = 5 + CInt((34 * CDbl(txbMaxdrehzahl.Text) / 1000)) \ 1
+            xpo4 = 5 + CInt(34 * CDbl(txbNenndrehzahl.Text) / 1000)
+            x4Max = 5 + CInt(34 * CDbl(txbMaxdrehzahl.Text) / 1000)
 
             'Wenn 4. Gang unmittelbar nach 3. Gang, dann x3Max
             If Not txbGang3.Text = "0" And IsNumeric(txbGang3.Text) Then
-                xpo3 = 5 + CInt(34 * clsCalc.Schaltdrehzahl(txbGang4.Text, txbGang3.Text) / 1000) \ 1
-                diagrammerstellung.DrawLine(New Pen(Color.Magenta), xpo3, x3Nenn, xpo4, x4Nenn)
+                xpo3 = 5 + CInt(34 * clsCalc.Schaltdrehzahl(txbGang4.Text, txbGang3.Text) / 1000)
+                diagrammerstellung.DrawLine(New Pen(Color.Magenta), xpo3, y3Nenn, xpo4, y4Nenn)
             Else
-                diagrammerstellung.DrawLine(New Pen(Color.Magenta), 5, 395, xpo4, x4Nenn)
+                diagrammerstellung.DrawLine(New Pen(Color.Magenta), 5, 395, xpo4, y4Nenn)
             End If
-            diagrammerstellung.DrawLine(New Pen(Color.Black), xpo4, x4Nenn, x4Max, y4)
+            diagrammerstellung.DrawLine(New Pen(Color.Black), xpo4, y4Nenn, x4Max, y4)
         End If
 
         'Zeichnung 5.Gang
         If Not txbVmax5.Text = "" And Not txbVmax5.Text = "0" And IsNumeric(txbMaxdrehzahl.Text) And
             IsNumeric(txbNenndrehzahl.Text) And IsNumeric(txbPrimaer.Text) And IsNumeric(txbRadumfang.Text) Then
-            y5 = 395 - CInt(txbVmax5.Text) \ 1
-            x5Nenn = 395 - CInt(clsCalc.Vnenn(txbGang5.Text, txbNenndrehzahl.Text)) \ 1
+            y5 = 395 - CInt(txbVmax5.Text)
+            y5Nenn = 395 - CInt(clsCalc.Vnenn(txbGang5.Text, txbNenndrehzahl.Text))
 
-            xpo5 = 5 + CInt((34 * CDbl(txbNenndrehzahl.Text) / 1000)) \ 1
-            x5Max = 5 + CInt((34 * CDbl(txbMaxdrehzahl.Text) / 1000)) \ 1
+            xpo5 = 5 + CInt(34 * CDbl(txbNenndrehzahl.Text) / 1000)
+            x5Max = 5 + CInt(34 * CDbl(txbMaxdrehzahl.Text) / 1000)
 
             'Wenn 5. Gang unmittelbar nach 4. Gang, dann x4Max
             If Not txbGang4.Text = "0" And IsNumeric(txbGang4.Text) Then
-                xpo4 = 5 + CInt(34 * clsCalc.Schaltdrehzahl(txbGang5.Text, txbGang4.Text) / 1000) \ 1
-                diagrammerstellung.DrawLine(New Pen(Color.Brown), xpo4, x4Nenn, xpo5, x5Nenn)
+                xpo4 = 5 + CInt(34 * clsCalc.Schaltdrehzahl(txbGang5.Text, txbGang4.Text) / 1000)
+                diagrammerstellung.DrawLine(New Pen(Color.Brown), xpo4, y4Nenn, xpo5, y5Nenn)
             Else
-                diagrammerstellung.DrawLine(New Pen(Color.Brown), 5, 395, xpo5, x5Nenn)
+                diagrammerstellung.DrawLine(New Pen(Color.Brown), 5, 395, xpo5, y5Nenn)
             End If
-            diagrammerstellung.DrawLine(New Pen(Color.Black), xpo5, x5Nenn, x5Max, y5)
+            diagrammerstellung.DrawLine(New Pen(Color.Black), xpo5, y5Nenn, x5Max, y5)
 
 
         End If
@@ -161,20 +160,20 @@ Partial Public Class BikeDesigner
         'Zeichnung 6.Gang
         If Not txbVmax6.Text = "" And Not txbVmax6.Text = "0" And IsNumeric(txbMaxdrehzahl.Text) And
             IsNumeric(txbNenndrehzahl.Text) And IsNumeric(txbPrimaer.Text) And IsNumeric(txbRadumfang.Text) Then
-            y6 = 395 - CInt(txbVmax6.Text) \ 1
-            x6Nenn = 395 - CInt(clsCalc.Vnenn(txbGang6.Text, txbNenndrehzahl.Text)) \ 1
+            y6 = 395 - CInt(txbVmax6.Text)
+            y6Nenn = 395 - CInt(clsCalc.Vnenn(txbGang6.Text, txbNenndrehzahl.Text))
 
-            xpo6 = 5 + CInt((34 * CDbl(txbNenndrehzahl.Text) / 1000)) \ 1
-            x6Max = 5 + CInt((34 * CDbl(txbMaxdrehzahl.Text) / 1000)) \ 1
+            xpo6 = 5 + CInt(34 * CDbl(txbNenndrehzahl.Text) / 1000)
+            x6Max = 5 + CInt(34 * CDbl(txbMaxdrehzahl.Text) / 1000)
 
             'Wenn 6.Gang unmittelbar nach 5. Gang, dann x5Max
             If Not txbGang5.Text = "0" And IsNumeric(txbGang5.Text) Then
-                xpo5 = 5 + CInt(34 * clsCalc.Schaltdrehzahl(txbGang6.Text, txbGang5.Text) / 1000) \ 1
-                diagrammerstellung.DrawLine(New Pen(Color.HotPink), xpo5, x5Nenn, xpo6, x6Nenn)
+                xpo5 = 5 + CInt(34 * clsCalc.Schaltdrehzahl(txbGang6.Text, txbGang5.Text) / 1000)
+                diagrammerstellung.DrawLine(New Pen(Color.HotPink), xpo5, y5Nenn, xpo6, y6Nenn)
             Else
-                diagrammerstellung.DrawLine(New Pen(Color.HotPink), 5, 395, xpo6, x6Nenn)
+                diagrammerstellung.DrawLine(New Pen(Color.HotPink), 5, 395, xpo6, y6Nenn)
             End If
-            diagrammerstellung.DrawLine(New Pen(Color.Black), xpo6, x6Nenn, x6Max, y6)
+            diagrammerstellung.DrawLine(New Pen(Color.Black), xpo6, y6Nenn, x6Max, y6)
         End If
 
         'Zeichnet Rechteck Maxdrehzahl
@@ -188,10 +187,10 @@ Partial Public Class BikeDesigner
                 Dim ColorMax As Color = Color.FromArgb(130, 255, 0, 0)
                 Dim brushMax As New SolidBrush(ColorMax)
 
-                xPlus = 5 + CInt(34 * CDbl(txbMaxdrehzahl.Text) / 1000) \ 1
+                xPlus = 5 + CInt(34 * CDbl(txbMaxdrehzahl.Text) / 1000)
                 ' The width is chosen so the band always ends at x = 567, whatever the max
                 ' rpm. For example, 10000 rpm gives a left edge of 345 and a width of 222.
-                xMaxDz = 562 - CInt(34 * CDbl(txbMaxdrehzahl.Text) / 1000) \ 1
+                xMaxDz = 562 - CInt(34 * CDbl(txbMaxdrehzahl.Text) / 1000)
                 diagrammerstellung.FillRectangle(brushMax, xPlus, 5, xMaxDz, 390)
             End If
         End If
@@ -203,15 +202,15 @@ Partial Public Class BikeDesigner
                 Dim ColorNenn As Color = Color.FromArgb(30, 0, 255, 0)
                 Dim brushNenn As New SolidBrush(ColorNenn)
 
-                xPlus = 5 + CInt((34 * CDbl(txbNenndrehzahl.Text) / 1000)) \ 1
+                xPlus = 5 + CInt(34 * CDbl(txbNenndrehzahl.Text) / 1000)
                 If IsNumeric(txbMaxdrehzahl.Text) Then
                     ' The width reduces to (max x − rated x), so this band stops where the max
                     ' band starts. For example, 8000 and 10000 rpm give a left edge of 277 and
                     ' a width of 68.
-                    xNenndz = 562 - CInt(34 * CDbl(txbNenndrehzahl.Text) / 1000) \ 1 - (562 - CInt(34 * CDbl(txbMaxdrehzahl.Text) / 1000) \ 1)
+                    xNenndz = 562 - CInt(34 * CDbl(txbNenndrehzahl.Text) / 1000) - (562 - CInt(34 * CDbl(txbMaxdrehzahl.Text) / 1000))
                 Else
                     ' Without a max rpm, the rated band runs to the right edge at 567.
-                    xNenndz = 562 - CInt(34 * CDbl(txbNenndrehzahl.Text) / 1000) \ 1
+                    xNenndz = 562 - CInt(34 * CDbl(txbNenndrehzahl.Text) / 1000)
                 End If
 
                 diagrammerstellung.FillRectangle(brushNenn, xPlus, 5, xNenndz, 390)
