@@ -305,7 +305,6 @@ Partial Public Class BikeDesigner
 
     ' Öffnet Dialogfenster für Öffnen Button
     Private Sub btnOeffnen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOeffnen.Click
-        Dim boolYes As Boolean = True
         Dim dlgOeffnen As New OpenFileDialog()
         With dlgOeffnen
             .Title = "Datei öffnen"
@@ -343,14 +342,13 @@ Partial Public Class BikeDesigner
                 txbGang6.Text = clsDatareader.gang6
                 ckbRadumfang.Selected = clsDatareader.ckbRadumfang
 
-                ' Case boolYes is the same as Case True. The loaded circumference text is kept
-                ' as it is and not recalculated.
+                ' The loaded circumference text is kept as it is and not recalculated.
                 Select Case ckbRadumfang.Selected
                     Case False
                         clsDatareader.ckbRadumfang = False
                         txbRadumfang.ReadOnly = True
                         txbRadumfang.BackColor = Color.LightGray
-                    Case boolYes
+                    Case True
                         clsDatareader.ckbRadumfang = True
                         txbRadumfang.ReadOnly = False
                         txbRadumfang.BackColor = Color.White
@@ -362,7 +360,6 @@ Partial Public Class BikeDesigner
 
     ' Zeichnung Raster mit aktuellen Daten
     Private Sub ckbRadumfang_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ckbRadumfang.Click
-        Dim boolYes As Boolean = True
 
         ' When the button is not selected, the circumference box is read-only and shows
         ' clsCalc.Reifenumfang(). When selected, the user types their own value.
@@ -373,7 +370,7 @@ Partial Public Class BikeDesigner
                 txbRadumfang.ReadOnly = True
                 txbRadumfang.BackColor = Color.LightGray
                 txbRadumfang.Text = clsCalc.Reifenumfang() 'Befüllung RadumfangsTB
-            Case boolYes
+            Case True
                 clsDatareader.ckbRadumfang = True
                 txbRadumfang.ReadOnly = False
                 txbRadumfang.BackColor = Color.White

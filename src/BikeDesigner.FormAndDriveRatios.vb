@@ -73,40 +73,40 @@ Partial Public Class BikeDesigner
         ' boxes. Nothing is recalculated before printing.
         Dim printdata As New clsPrint
 
-        printdata.gang1 = txbGang1.Text.ToString
-        printdata.gang2 = txbGang2.Text.ToString
-        printdata.gang3 = txbGang3.Text.ToString
-        printdata.gang4 = txbGang4.Text.ToString
-        printdata.gang5 = txbGang5.Text.ToString
-        printdata.gang6 = txbGang6.Text.ToString
+        printdata.gang1 = txbGang1.Text
+        printdata.gang2 = txbGang2.Text
+        printdata.gang3 = txbGang3.Text
+        printdata.gang4 = txbGang4.Text
+        printdata.gang5 = txbGang5.Text
+        printdata.gang6 = txbGang6.Text
 
-        printdata.gesuebersetzung1 = txbGesueb1.Text.ToString
-        printdata.gesuebersetzung2 = txbGesueb2.Text.ToString
-        printdata.gesuebersetzung3 = txbGesueb3.Text.ToString
-        printdata.gesuebersetzung4 = txbGesueb4.Text.ToString
-        printdata.gesuebersetzung5 = txbGesueb5.Text.ToString
-        printdata.gesuebersetzung6 = txbGesueb6.Text.ToString
+        printdata.gesuebersetzung1 = txbGesueb1.Text
+        printdata.gesuebersetzung2 = txbGesueb2.Text
+        printdata.gesuebersetzung3 = txbGesueb3.Text
+        printdata.gesuebersetzung4 = txbGesueb4.Text
+        printdata.gesuebersetzung5 = txbGesueb5.Text
+        printdata.gesuebersetzung6 = txbGesueb6.Text
 
-        printdata.Vmax1 = txbVmax1.Text.ToString
-        printdata.Vmax2 = txbVmax2.Text.ToString
-        printdata.Vmax3 = txbVmax3.Text.ToString
-        printdata.Vmax4 = txbVmax4.Text.ToString
-        printdata.Vmax5 = txbVmax5.Text.ToString
-        printdata.Vmax6 = txbVmax6.Text.ToString
+        printdata.Vmax1 = txbVmax1.Text
+        printdata.Vmax2 = txbVmax2.Text
+        printdata.Vmax3 = txbVmax3.Text
+        printdata.Vmax4 = txbVmax4.Text
+        printdata.Vmax5 = txbVmax5.Text
+        printdata.Vmax6 = txbVmax6.Text
 
-        printdata.Primaer = txbPrimaer.Text.ToString
+        printdata.Primaer = txbPrimaer.Text
         ' Load selects index 0 in both sprocket boxes, so SelectedItem is set by the time
         ' printing is reached.
         printdata.Ritzel = cboRitzel.SelectedItem.ToString
         printdata.Kettenrad = cboKettenrad.SelectedItem.ToString
-        printdata.Sekundaer = txbSekundaer.Text.ToString
-        printdata.Reifenbr = txbReifenbreite.Text.ToString
-        printdata.Raddurchm = txbRaddurchmesser.Text.ToString
-        printdata.ReifenQ = txbReifenquerschnitt.Text.ToString
-        printdata.Radumfang = txbRadumfang.Text.ToString
-        printdata.Nenndrehz = txbNenndrehzahl.Text.ToString
-        printdata.Maxdrehz = txbMaxdrehzahl.Text.ToString
-        printdata.Kommentar = txbKommentar.Text.ToString
+        printdata.Sekundaer = txbSekundaer.Text
+        printdata.Reifenbr = txbReifenbreite.Text
+        printdata.Raddurchm = txbRaddurchmesser.Text
+        printdata.ReifenQ = txbReifenquerschnitt.Text
+        printdata.Radumfang = txbRadumfang.Text
+        printdata.Nenndrehz = txbNenndrehzahl.Text
+        printdata.Maxdrehz = txbMaxdrehzahl.Text
+        printdata.Kommentar = txbKommentar.Text
         printdata.graphic = pbDiagramm.Image
 
         printdata.Filename = Filename

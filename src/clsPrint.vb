@@ -85,7 +85,6 @@ Public Class clsPrint
   ''' </summary>
   Private Sub printpage(ByVal sender As Object, ByVal e As Printing.PrintPageEventArgs)
     Dim l As Single
-    Dim x As Single
     Dim y As Single
     e.Graphics.DrawString("Gangdiagramm ", New Font("Arial", 16, FontStyle.Underline), Brushes.Black, 300, 25)
     ' The implicit conversion uses the current culture, so the date format follows the user's
@@ -97,16 +96,14 @@ Public Class clsPrint
     ' 115 to 115 + 18 × 21 = 493.
     y = 115
     For l = 380 To 20 Step -20
-      x = l
-      e.Graphics.DrawString(x, New Font("Arial", 10, FontStyle.Bold), Brushes.Black, 115, y)
+      e.Graphics.DrawString(l, New Font("Arial", 10, FontStyle.Bold), Brushes.Black, 115, y)
       y += 21
     Next l
     ' This draws the engine speed labels 1 to 16, in thousands, placed 35 units apart. They run
     ' from x = 180 to 180 + 15 × 35 = 705, along y = 530.
     y = 180
     For l = 1 To 16
-      x = l
-      e.Graphics.DrawString(x, New Font("Arial", 10, FontStyle.Bold), Brushes.Black, y, 530)
+      e.Graphics.DrawString(l, New Font("Arial", 10, FontStyle.Bold), Brushes.Black, y, 530)
       y += 35
     Next l
     ' The axis labels above use fixed offsets, so they only line up if the image keeps the size
