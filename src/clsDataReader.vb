@@ -278,7 +278,7 @@ Public Class clsDataReader
         configData = CType(AppDataManager.LoadClientConfig(def, Filename), AppData)
         ' Reference check that is true only when LoadClientConfig returned the default passed in,
         ' meaning nothing was read.
-        _newConfig = CBool(configData Is def)
+        _newConfig = configData Is def
 
         prim = configData.Primärübersetzung
         Ritz = configData.Ritzel
@@ -375,7 +375,7 @@ Public Class clsDataReader
         Public Shared Function LoadClientConfig(ByVal initData As Object, ByVal file As String) As Object
 
             Dim fs As FileStream = Nothing
-            Dim sw As StreamReader = Nothing
+            Dim sr As StreamReader = Nothing
             Dim alXml As XmlTextReader = Nothing
 
             Try
@@ -386,8 +386,8 @@ Public Class clsDataReader
                 ' An empty file counts as no settings rather than as broken XML.
                 If fs.Length = 0 Then Return initData
 
-                sw = New StreamReader(fs, System.Text.Encoding.UTF8)
-                alXml = New XmlTextReader(sw)
+                sr = New StreamReader(fs, System.Text.Encoding.UTF8)
+                alXml = New XmlTextReader(sr)
                 ' External resources referenced from the document are not resolved.
                 alXml.XmlResolver = Nothing
                 ' Whitespace nodes are passed to the serializer instead of being dropped.
@@ -412,7 +412,7 @@ Public Class clsDataReader
                 ' underlying FileStream object.
                 If alXml IsNot Nothing Then alXml.Close()
                 ' The outer readers are closed first, then the stream.
-                If sw IsNot Nothing Then sw.Close()
+                If sr IsNot Nothing Then sr.Close()
                 If fs IsNot Nothing Then fs.Close()
             End Try
 
@@ -462,7 +462,7 @@ Public Class clsDataReader
 
             Dim iso As IsolatedStorageFile = Nothing
             Dim fs As IsolatedStorageFileStream = Nothing
-            Dim sw As StreamReader = Nothing
+            Dim sr As StreamReader = Nothing
 
             Try
                 iso = IsolatedStorageFile.GetUserStoreForAssembly()
@@ -470,12 +470,12 @@ Public Class clsDataReader
 
                 If fs.Length = 0 Then Return initData
 
-                sw = New StreamReader(fs, System.Text.Encoding.UTF8)
+                sr = New StreamReader(fs, System.Text.Encoding.UTF8)
 
                 Dim reader As New XmlSerializer(initData.GetType)
                 ' Deserializes straight from the StreamReader, without the reader settings used in
                 ' LoadClientConfig.
-                Return reader.Deserialize(sw)
+                Return reader.Deserialize(sr)
 
             Catch ex As Exception
                 MsgBox("Error in reading settings: " & ex.Message, _
@@ -483,7 +483,7 @@ Public Class clsDataReader
                 Return initData
 
             Finally
-                If sw IsNot Nothing Then sw.Close()
+                If sr IsNot Nothing Then sr.Close()
                 If fs IsNot Nothing Then fs.Close()
                 ' The store is closed after the stream opened in it.
                 If iso IsNot Nothing Then iso.Close()
